@@ -1,0 +1,74 @@
+Namespace HomeDB
+Partial Class HelpMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label112 As System.Windows.Forms.Label
+    Friend WithEvents Label113 As System.Windows.Forms.Label
+    Friend WithEvents KryptonLabel115 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel116 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel117 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents hpResizingColumns As System.Windows.Forms.Panel
+    Friend WithEvents lnkNewTable4 As System.Windows.Forms.LinkLabel
+    Friend WithEvents Label108 As System.Windows.Forms.Label
+    Friend WithEvents Label109 As System.Windows.Forms.Label
+    Friend WithEvents Label110 As System.Windows.Forms.Label
+    Friend WithEvents KryptonLabel112 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel113 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel114 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents hpColumnOrder As System.Windows.Forms.Panel
+    Friend WithEvents lnkNewTable5 As System.Windows.Forms.LinkLabel
+    Friend WithEvents Label114 As System.Windows.Forms.Label
+    Friend WithEvents Label115 As System.Windows.Forms.Label
+    Friend WithEvents Label116 As System.Windows.Forms.Label
+    Friend WithEvents KryptonLabel118 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel119 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel120 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents hpData As System.Windows.Forms.Panel
+    Friend WithEvents Label118 As System.Windows.Forms.Label
+    Friend WithEvents lnkToDeletingRows As System.Windows.Forms.LinkLabel
+    Friend WithEvents lnkToAddingRows As System.Windows.Forms.LinkLabel
+    Friend WithEvents KryptonLabel122 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents hpAddingRows As System.Windows.Forms.Panel
+    Friend WithEvents Label123 As System.Windows.Forms.Label
+    Friend WithEvents Label124 As System.Windows.Forms.Label
+    Friend WithEvents Label126 As System.Windows.Forms.Label
+    Friend WithEvents KryptonLabel127 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel129 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel130 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents hpDeletingRows As System.Windows.Forms.Panel
+    Friend WithEvents Label119 As System.Windows.Forms.Label
+    Friend WithEvents Label120 As System.Windows.Forms.Label
+    Friend WithEvents Label121 As System.Windows.Forms.Label
+    Friend WithEvents KryptonLabel123 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel124 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel125 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents hpSavingChanges As System.Windows.Forms.Panel
+    Friend WithEvents Label122 As System.Windows.Forms.Label
+    Friend WithEvents KryptonLabel131 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents hpDataTypes As System.Windows.Forms.Panel
+    Friend WithEvents KryptonLabel128 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents Label127 As System.Windows.Forms.Label
+    Friend WithEvents Label125 As System.Windows.Forms.Label
+    Friend WithEvents KryptonLabel126 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel132 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents Label128 As System.Windows.Forms.Label
+    Friend WithEvents KryptonLabel134 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents Label130 As System.Windows.Forms.Label
+    Friend WithEvents KryptonLabel133 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents Label129 As System.Windows.Forms.Label
+    Friend WithEvents lnkToDataTypes2 As System.Windows.Forms.LinkLabel
+    Friend WithEvents KryptonLabel135 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents Label131 As System.Windows.Forms.Label
+    Friend WithEvents lnkDeleteDatabase As System.Windows.Forms.LinkLabel
+    Friend WithEvents lblForward As System.Windows.Forms.Label
+    Friend WithEvents lblBack As System.Windows.Forms.Label
+    Friend WithEvents hpCloneDatabase As System.Windows.Forms.Panel
+    Friend WithEvents Label134 As System.Windows.Forms.Label
+    Friend WithEvents KryptonLabel137 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents Label135 As System.Windows.Forms.Label
+    Friend WithEvents Label136 As System.Windows.Forms.Label
+    Friend WithEvents KryptonLabel138 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel139 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents Label137 As System.Windows.Forms.Label
+End Class
+End Namespace

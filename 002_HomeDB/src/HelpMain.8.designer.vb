@@ -1,0 +1,73 @@
+Namespace HomeDB
+Partial Class HelpMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lnkChangingPassword As System.Windows.Forms.LinkLabel
+    Friend WithEvents lnkDeletingUsers As System.Windows.Forms.LinkLabel
+    Friend WithEvents lnkAddingUsers As System.Windows.Forms.LinkLabel
+    Friend WithEvents hpDeletingDatabase As System.Windows.Forms.Panel
+    Friend WithEvents Label53 As System.Windows.Forms.Label
+    Friend WithEvents Label56 As System.Windows.Forms.Label
+    Friend WithEvents Label57 As System.Windows.Forms.Label
+    Friend WithEvents Label58 As System.Windows.Forms.Label
+    Friend WithEvents KryptonLabel62 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel63 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel64 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel65 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents hpTables As System.Windows.Forms.Panel
+    Friend WithEvents Label59 As System.Windows.Forms.Label
+    Friend WithEvents KryptonLabel70 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents lnkAddNewTable As System.Windows.Forms.LinkLabel
+    Friend WithEvents lnkToColumns As System.Windows.Forms.LinkLabel
+    Friend WithEvents Label60 As System.Windows.Forms.Label
+    Friend WithEvents lnkSortingData As System.Windows.Forms.LinkLabel
+    Friend WithEvents lnkFilteringData As System.Windows.Forms.LinkLabel
+    Friend WithEvents lnkDeleteTable As System.Windows.Forms.LinkLabel
+    Friend WithEvents KryptonLabel66 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents hpAddNewTable As System.Windows.Forms.Panel
+    Friend WithEvents Label61 As System.Windows.Forms.Label
+    Friend WithEvents Label62 As System.Windows.Forms.Label
+    Friend WithEvents Label63 As System.Windows.Forms.Label
+    Friend WithEvents Label64 As System.Windows.Forms.Label
+    Friend WithEvents KryptonLabel68 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel69 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel71 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel72 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents lnkOpeningTables As System.Windows.Forms.LinkLabel
+    Friend WithEvents hpDeleteTables As System.Windows.Forms.Panel
+    Friend WithEvents Label65 As System.Windows.Forms.Label
+    Friend WithEvents Label66 As System.Windows.Forms.Label
+    Friend WithEvents Label67 As System.Windows.Forms.Label
+    Friend WithEvents KryptonLabel74 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel75 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents labelthing As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents hpOpeningTables As System.Windows.Forms.Panel
+    Friend WithEvents Label69 As System.Windows.Forms.Label
+    Friend WithEvents Label70 As System.Windows.Forms.Label
+    Friend WithEvents Label71 As System.Windows.Forms.Label
+    Friend WithEvents KryptonLabel77 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel78 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel79 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel83 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents lnkToData As System.Windows.Forms.LinkLabel
+    Friend WithEvents Label76 As System.Windows.Forms.Label
+    Friend WithEvents hpSorting As System.Windows.Forms.Panel
+    Friend WithEvents Label77 As System.Windows.Forms.Label
+    Friend WithEvents KryptonLabel84 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents LinkLabel5 As System.Windows.Forms.LinkLabel
+    Friend WithEvents Label78 As System.Windows.Forms.Label
+    Friend WithEvents KryptonLabel85 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents Label79 As System.Windows.Forms.Label
+    Friend WithEvents Label80 As System.Windows.Forms.Label
+    Friend WithEvents KryptonLabel86 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel87 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents Label81 As System.Windows.Forms.Label
+    Friend WithEvents hpAddFilterItems As System.Windows.Forms.Panel
+    Friend WithEvents Label82 As System.Windows.Forms.Label
+    Friend WithEvents Label83 As System.Windows.Forms.Label
+    Friend WithEvents Label84 As System.Windows.Forms.Label
+    Friend WithEvents Label85 As System.Windows.Forms.Label
+    Friend WithEvents KryptonLabel88 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel89 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+End Class
+End Namespace

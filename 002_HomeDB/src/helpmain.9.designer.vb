@@ -1,0 +1,70 @@
+Namespace HomeDB
+Partial Class HelpMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents KryptonLabel90 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents klkl As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents lnkDataFilters1 As System.Windows.Forms.LinkLabel
+    Friend WithEvents Label86 As System.Windows.Forms.Label
+    Friend WithEvents KryptonLabel91 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents Label87 As System.Windows.Forms.Label
+    Friend WithEvents KryptonLabel92 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents Label88 As System.Windows.Forms.Label
+    Friend WithEvents KryptonLabel93 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents Label89 As System.Windows.Forms.Label
+    Friend WithEvents KryptonLabel94 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents hpOpeningFilter As System.Windows.Forms.Panel
+    Friend WithEvents lnkDataFilters2 As System.Windows.Forms.LinkLabel
+    Friend WithEvents Label94 As System.Windows.Forms.Label
+    Friend WithEvents Label95 As System.Windows.Forms.Label
+    Friend WithEvents Label96 As System.Windows.Forms.Label
+    Friend WithEvents Label97 As System.Windows.Forms.Label
+    Friend WithEvents KryptonLabel99 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel100 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel101 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel102 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents hpSavingFilter As System.Windows.Forms.Panel
+    Friend WithEvents lnkDataFilters3 As System.Windows.Forms.LinkLabel
+    Friend WithEvents Label90 As System.Windows.Forms.Label
+    Friend WithEvents Label91 As System.Windows.Forms.Label
+    Friend WithEvents Label92 As System.Windows.Forms.Label
+    Friend WithEvents Label93 As System.Windows.Forms.Label
+    Friend WithEvents KryptonLabel95 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel96 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel97 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel98 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents hpClearingFilter As System.Windows.Forms.Panel
+    Friend WithEvents lnkDataFilters4 As System.Windows.Forms.LinkLabel
+    Friend WithEvents Label98 As System.Windows.Forms.Label
+    Friend WithEvents Label99 As System.Windows.Forms.Label
+    Friend WithEvents Label100 As System.Windows.Forms.Label
+    Friend WithEvents KryptonLabel104 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel105 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel106 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents hpColumns As System.Windows.Forms.Panel
+    Friend WithEvents lnkResizingColumns As System.Windows.Forms.LinkLabel
+    Friend WithEvents lnkDeletingColumns As System.Windows.Forms.LinkLabel
+    Friend WithEvents lnkAddNewColumns As System.Windows.Forms.LinkLabel
+    Friend WithEvents dddd As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents Label101 As System.Windows.Forms.Label
+    Friend WithEvents lnkChangingColumnOrder As System.Windows.Forms.LinkLabel
+    Friend WithEvents hpAddingColumns As System.Windows.Forms.Panel
+    Friend WithEvents lnkNewTable2 As System.Windows.Forms.LinkLabel
+    Friend WithEvents Label102 As System.Windows.Forms.Label
+    Friend WithEvents Label103 As System.Windows.Forms.Label
+    Friend WithEvents Label104 As System.Windows.Forms.Label
+    Friend WithEvents KryptonLabel103 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel107 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel108 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents Label105 As System.Windows.Forms.Label
+    Friend WithEvents KryptonLabel109 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents Label107 As System.Windows.Forms.Label
+    Friend WithEvents KryptonLabel111 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents lnkToDataTypes As System.Windows.Forms.LinkLabel
+    Friend WithEvents Label106 As System.Windows.Forms.Label
+    Friend WithEvents KryptonLabel110 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents hpDeletingColumns As System.Windows.Forms.Panel
+    Friend WithEvents lnkNewTable3 As System.Windows.Forms.LinkLabel
+    Friend WithEvents Label111 As System.Windows.Forms.Label
+End Class
+End Namespace
