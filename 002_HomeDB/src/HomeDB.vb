@@ -240,7 +240,8 @@ Public Class HomeDB
 
     Private Sub tsRestore_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsRestore.Click
         Dim Res As New Restore(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\HomeDB\Databases\", Me)
-        Res.ShowDialog()
+        ' The restored database is listed for Open Database at once.
+        If Res.ShowDialog() = Windows.Forms.DialogResult.OK Then HomeDBMain.LoadDatabases()
     End Sub
 
     Private Sub tsBackup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsBackup.Click
@@ -267,7 +268,7 @@ Public Class HomeDB
                             If CopyDirectory(CurrentDatabase.FolderPath, fbdMain.SelectedPath & "\" & CurrentDatabase.Name & " - HomeDB Backup", False) = True Then
                                 ' The .hbak file is created inside the backup folder, and only
                                 ' after the copy succeeds.
-                                File.Create(fbdMain.SelectedPath & "\" & CurrentDatabase.Name & " - HomeDB Backup\" & CurrentDatabase.Name & ".hbak")
+                                File.Create(fbdMain.SelectedPath & "\" & CurrentDatabase.Name & " - HomeDB Backup\" & CurrentDatabase.Name & ".hbak").Close()
                                 MessageBox.Show("Backup completed!", "Done", MessageBoxButtons.OK, MessageBoxIcon.Information)
                             Else
                                 MessageBox.Show("An error occured while backing up the database", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)

@@ -1,4 +1,5 @@
 Imports Microsoft.Office.Interop.Word
+Imports Word = Microsoft.Office.Interop.Word
 Imports System.Runtime.InteropServices
 Namespace HomeDB
 ''' <summary>
@@ -8,7 +9,7 @@ Public Class InvoiceDocument
 
 #Region " Declarations "
 
-    Private _DocumentContent As Document
+    Private _DocumentContent As Word.Document
     Private _ApplicationInstance As Application
     Private _InvoiceLines() As String
 
@@ -29,7 +30,7 @@ Public Class InvoiceDocument
             _CustomerName = value
         End Set
     End Property
-    Public ReadOnly Property DocumentContent() As Document
+    Public ReadOnly Property DocumentContent() As Word.Document
         Get
             Return _DocumentContent
         End Get
@@ -106,7 +107,7 @@ Public Class InvoiceDocument
 
 
         ' Creates a Table object, across which I will enter in info
-        Dim TableHeader As Table = _ApplicationInstance.ActiveDocument.Tables.Add(MyPara1.Range, 1, 2)
+        Dim TableHeader As Word.Table = _ApplicationInstance.ActiveDocument.Tables.Add(MyPara1.Range, 1, 2)
         ' Sets the spacing after the paragraph.
         TableHeader.Range.ParagraphFormat.SpaceAfter = 6
         Dim shp As InlineShapes = TableHeader.Cell(1, 1).Range.InlineShapes
@@ -174,7 +175,7 @@ Public Class InvoiceDocument
         Dim Para6 As Paragraph = _ApplicationInstance.ActiveDocument.Content.Paragraphs.Add()
 
         ' Creates a Table object, across which I will enter in info
-        Dim TableDet As Table = _ApplicationInstance.ActiveDocument.Tables.Add(Para6.Range, _InvoiceLines.Length + 1, 2)
+        Dim TableDet As Word.Table = _ApplicationInstance.ActiveDocument.Tables.Add(Para6.Range, _InvoiceLines.Length + 1, 2)
         ' Sets the spacing after the paragraph.
         TableDet.Range.ParagraphFormat.SpaceAfter = 6
         ' Splits the table width one quarter to the amount column and the rest to the text column.

@@ -1,7 +1,7 @@
 Imports Microsoft.Office
 Imports Microsoft.Office.Interop
 
-Partial Public Class SuperHomeTable
+Partial Public Class HomeGrid
     ''' <summary>
     ''' NewRecord makes OpenForm start with empty inputs and SaveForm append a row. ExistingRecord
     ''' loads from and writes to the selected grid row.
@@ -22,6 +22,22 @@ Partial Public Class SuperHomeTable
 
     Private _SubTableBindings() As BindingSource
 
+    'The form that shows this grid, owner of the dialogs it opens
+    Private _Owner As Form
+
+    'Column and value that link this grid's rows to the parent record, when it shows a child table
+    Public _LinkColumn As String
+    Public _LinkValue As String
+
+    'Write the table's files when the record form is saved
+    Public SaveToSource_OnFormSave As Boolean
+
+    'The conditions narrowing the rows shown, kept in the "Filters" table of DataObject
+    Public Filter As New Filter(Nothing)
+
+    'Columns whose cells hold a path opened through the Link dialog
+    Private _LinkColumns As New List(Of String)
+
     ''' <summary>
     ''' Each dataset's Tables(0) is its main table. A "DropDowns" table in it links columns to other
     ''' tables by name.
@@ -38,6 +54,7 @@ Partial Public Class SuperHomeTable
             ' and then grows the array by one. With two matches the array goes from length 1 to 3,
             ' and the trim below cuts it to 2.
             ReDim _SubTables(0)
+            If IsNothing(_AllTables) Then Exit Property
 
             'The "all tables" array will hold all of the connected tables
             '(except itself), so we must now check to see if this one
@@ -131,8 +148,9 @@ Partial Public Class SuperHomeTable
         End Get
     End Property
 
-    Public Sub New()
+    Public Sub New(Optional ByVal Owner As Form = Nothing)
         InitializeComponent()
+        _Owner = Owner
 
         ' Both panels fill the control. Switching Visible between them flips from the grid view to
         ' the entry form.
@@ -148,7 +166,7 @@ Partial Public Class SuperHomeTable
         chEditInGrid.Checked = False
     End Sub
 
-    Private Function BindDataToSubTable(ByRef Target As SuperHomeTable, _
+    Private Function BindDataToSubTable(ByRef Target As HomeGrid, _
                                         ByRef BindingObject As BindingSource, _
                                         ByVal DataObject As DataSet) As Boolean
 
@@ -226,7 +244,7 @@ Partial Public Class SuperHomeTable
 
     End Sub
 
-    Private Sub GetDropDownSourceData(ByVal ColName As String, ByRef DropDown As ComponentFactory.Krypton.Toolkit.KryptonComboBox)
+    Private Sub GetDropDownSourceData(ByVal ColName As String, ByVal DropDown As IList)
         Dim i As Integer
         Dim DisplayCol As String
         Dim tblName As String
@@ -250,12 +268,12 @@ Partial Public Class SuperHomeTable
                             ' Items are cleared only once the source table is found. If none
                             ' matches, or a lookup throws, the combo keeps what it had, which is
                             ' empty for a new one.
-                            DropDown.Items.Clear()
+                            DropDown.Clear()
 
                             'Loop through the array table's rows for the specified data source column, but
                             'from the correct table
                             For colIndex = 0 To AllTables(tblIndex).Tables(0).Rows.Count - 1
-                                DropDown.Items.Add(AllTables(tblIndex).Tables(0).Rows(colIndex)(DisplayCol))
+                                DropDown.Add(AllTables(tblIndex).Tables(0).Rows(colIndex)(DisplayCol))
                             Next
 
                             ' This stops at the first matching source table, so later "DropDowns"
@@ -439,7 +457,7 @@ Partial Public Class SuperHomeTable
                         pnlFormControls.Controls.Add(cmb)
                         ' Items must be loaded before Text is set below, so that the stored value
                         ' can be selected.
-                        GetDropDownSourceData(cmb.Name, cmb)
+                        GetDropDownSourceData(cmb.Name, cmb.Items)
                         If Mode = FormMode.ExistingRecord Then
                             'Grab existing value
                             If Not IsDBNull(grdMain.SelectedRows(0).Cells(_DataObject.Tables(0).Columns(i).ColumnName).Value) Then
@@ -591,6 +609,103 @@ Partial Public Class SuperHomeTable
         btn.Values.Text = Text
     End Sub
 
+    ''' <summary>
+    ''' Returns the full type name of a column of the first table, such as "System.DateTime", or ""
+    ''' when no column has this name.
+    ''' </summary>
+    Function GetColumnDataType(ByVal Name As String) As String
+        For Each col As DataColumn In _DataObject.Tables(0).Columns
+            If col.ColumnName = Name Then
+                Return col.DataType.ToString
+            End If
+        Next
+
+        Return ""
+    End Function
+
+    'Puts NewCol in place of any grid column of that name, so calling a CheckFor method again adds
+    'no duplicate
+    Private Sub ReplaceColumn(ByVal NewCol As DataGridViewColumn, ByVal Name As String)
+        NewCol.Name = Name
+        NewCol.DataPropertyName = Name
+        NewCol.HeaderText = Name
+        If grdMain.Columns.Contains(Name) Then grdMain.Columns.Remove(Name)
+        grdMain.Columns.Add(NewCol)
+    End Sub
+
+    ''' <summary>
+    ''' Modifies table to have DateTimePickers for Date fields
+    ''' </summary>
+    Public Sub CheckForDateColumn()
+        For Each col As DataColumn In _DataObject.Tables(0).Columns
+            If GetColumnDataType(col.ColumnName) = "System.DateTime" Then
+                Dim c As New ComponentFactory.Krypton.Toolkit.KryptonDataGridViewDateTimePickerColumn
+                ' The check box allows a date cell to be left without a value.
+                c.ShowCheckBox = True
+                ReplaceColumn(c, col.ColumnName)
+            End If
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Modifies table to have ComboBoxes for the columns named in the "DropDowns" table, listing the
+    ''' values of the linked table in AllTables
+    ''' </summary>
+    Public Sub CheckForDropDowns()
+        If Not WorldClass.FindTable("DropDowns", _DataObject) Then Exit Sub
+        For Each row As DataRow In _DataObject.Tables("DropDowns").Rows
+            If _DataObject.Tables(0).Columns.Contains(row.Item("Column")) Then
+                Dim NewCol As New ComponentFactory.Krypton.Toolkit.KryptonDataGridViewComboBoxColumn
+                ' DropDownList limits entry to the listed values.
+                NewCol.DropDownStyle = ComboBoxStyle.DropDownList
+                GetDropDownSourceData(row.Item("Column"), NewCol.Items)
+                ReplaceColumn(NewCol, row.Item("Column"))
+            End If
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Modifies table to have link cells, opening the Link dialog, for the columns named in the
+    ''' "Links" table
+    ''' </summary>
+    Public Sub CheckForLinks()
+        _LinkColumns.Clear()
+        If Not WorldClass.FindTable("Links", _DataObject) Then Exit Sub
+        For Each row As DataRow In _DataObject.Tables("Links").Rows
+            If _DataObject.Tables(0).Columns.Contains(row.Item("Column")) Then
+                _LinkColumns.Add(row.Item("Column"))
+                ReplaceColumn(New DataGridViewLinkColumn, row.Item("Column"))
+            End If
+        Next
+    End Sub
+
+    'Offers the NewColumn dialog and shows the new column
+    Public Sub AddColumn()
+        Dim dlg As New NewColumn(_DataObject, _AllTables)
+        If dlg.ShowDialog(_Owner) = DialogResult.OK Then Rebind()
+    End Sub
+
+    'Binds the grid again, so that the columns added to or deleted from DataObject show
+    Private Sub Rebind()
+        Dim bs As BindingSource = DataSource
+        DataSource = Nothing
+        grdMain.Columns.Clear()
+        CheckForDropDowns()
+        CheckForLinks()
+        CheckForDateColumn()
+        DataSource = bs
+    End Sub
+
+    'Writes DataObject to the table's files, whose path without extension is its DataSetName
+    Private Sub SaveToSource()
+        grdMain.EndEdit()
+        DataSource.EndEdit()
+        SaveColumnWidths()
+        SaveColumnOrder()
+        _DataObject.WriteXmlSchema(_DataObject.DataSetName & ".xsd")
+        _DataObject.WriteXml(_DataObject.DataSetName & ".xml")
+    End Sub
+
     Public Sub SaveColumnWidths()
         Dim i As Integer
         Dim ColumnWidthTable As New DataTable("ColumnWidths")
@@ -700,6 +815,17 @@ Partial Public Class SuperHomeTable
         Catch ex As Exception
 
         End Try
+
+        'The filter kept in the "Filters" table is applied again
+        If Not IsNothing(bs) Then
+            Filter.BindingObject = bs
+            If Filter.FilterItems.Count = 0 AndAlso WorldClass.FindTable("Filters", DataObject) Then
+                For Each r As DataRow In DataObject.Tables("Filters").Rows
+                    If DataObject.Tables(0).Columns.Contains(r("Column")) Then Filter.AddFilterItem(DataObject.Tables(0).Columns(r("Column")), r("Operator"), r("Value"))
+                Next
+            End If
+            If Filter.FilterItems.Count > 0 Then Filter.SetFilter()
+        End If
     End Sub
 
 #End Region
@@ -720,6 +846,40 @@ Partial Public Class SuperHomeTable
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         SaveForm()
+        If SaveToSource_OnFormSave Then SaveToSource()
+    End Sub
+
+    Private Sub btnSaveGrid_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveGrid.Click
+        SaveToSource()
+    End Sub
+
+    Private Sub btnAddColumn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddColumn.Click
+        AddColumn()
+    End Sub
+
+    Private Sub btnDeleteColumn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDeleteColumn.Click
+        Dim dlg As New DeleteColumn(_DataObject)
+        If dlg.ShowDialog(_Owner) = DialogResult.OK Then Rebind()
+    End Sub
+
+    Private Sub btnFilter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFilter.Click
+        Dim dlg As New ApplyFilter(DataSource, _DataObject, Filter, Me)
+        If dlg.ShowDialog(_Owner) = DialogResult.OK Then
+            Filter.SetFilter()
+            'The items are kept in the "Filters" table, so the filter comes back with the table
+            _DataObject.Tables("Filters").Rows.Clear()
+            For Each item As FilterItem In Filter.FilterItems
+                _DataObject.Tables("Filters").Rows.Add(item.Column.ColumnName, item.OperatorString, item.Value)
+            Next
+        End If
+    End Sub
+
+    'A click on a link cell opens the Link dialog, where its path is set or opened
+    Private Sub grdMain_CellContentClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles grdMain.CellContentClick
+        If e.RowIndex < 0 OrElse Not _LinkColumns.Contains(grdMain.Columns(e.ColumnIndex).Name) Then Exit Sub
+        Dim cell As DataGridViewCell = grdMain.Rows(e.RowIndex).Cells(e.ColumnIndex)
+        Dim dlg As New Link(If(IsDBNull(cell.Value), "", cell.Value))
+        If dlg.ShowDialog(_Owner) = DialogResult.OK Then cell.Value = dlg.Path
     End Sub
 
     Private Sub chEditInGrid_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chEditInGrid.CheckedChanged
@@ -798,6 +958,13 @@ Partial Public Class SuperHomeTable
                 Next
             End If
         Next
+
+        'The child table opens showing only the rows linked to the selected record
+        If Not IsNothing(sdga) Then
+            Dim child As New SuperSubTable2(WorldClass.Edition, sdga, _AllTables, fld, lookvalue, WorldClass.FormCachePath, SaveToSource_OnFormSave)
+            child.SetBindingFilter(lookvalue, fld)
+            child.ShowDialog(_Owner)
+        End If
 
     End Sub
 

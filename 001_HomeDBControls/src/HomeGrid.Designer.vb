@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class SuperHomeTable
+Partial Class HomeGrid
     Inherits System.Windows.Forms.UserControl
 
     'UserControl overrides dispose to clean up the component list.
@@ -32,6 +32,10 @@ Partial Class SuperHomeTable
         Me.pnlFormControls = New System.Windows.Forms.Panel
         Me.btnClose = New ComponentFactory.Krypton.Toolkit.KryptonButton
         Me.btnSave = New ComponentFactory.Krypton.Toolkit.KryptonButton
+        Me.lblTableName = New ComponentFactory.Krypton.Toolkit.KryptonLabel
+        Me.btnAddColumn = New ComponentFactory.Krypton.Toolkit.KryptonButton
+        Me.btnDeleteColumn = New ComponentFactory.Krypton.Toolkit.KryptonButton
+        Me.btnSaveGrid = New ComponentFactory.Krypton.Toolkit.KryptonButton
         Me.pnlGrid.SuspendLayout()
         CType(Me.grdMain, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.pnlForm.SuspendLayout()
@@ -45,6 +49,10 @@ Partial Class SuperHomeTable
         Me.pnlGrid.Controls.Add(Me.btnDeleteRecord)
         Me.pnlGrid.Controls.Add(Me.grdMain)
         Me.pnlGrid.Controls.Add(Me.btnNewRecord)
+        Me.pnlGrid.Controls.Add(Me.lblTableName)
+        Me.pnlGrid.Controls.Add(Me.btnAddColumn)
+        Me.pnlGrid.Controls.Add(Me.btnDeleteColumn)
+        Me.pnlGrid.Controls.Add(Me.btnSaveGrid)
         Me.pnlGrid.Location = New System.Drawing.Point(0, 0)
         Me.pnlGrid.Name = "pnlGrid"
         Me.pnlGrid.Size = New System.Drawing.Size(350, 446)
@@ -262,6 +270,47 @@ Partial Class SuperHomeTable
         Me.btnNewRecord.TabStop = False
         Me.btnNewRecord.Values.Text = "New Record"
         '
+        'lblTableName
+        '
+        Me.lblTableName.Location = New System.Drawing.Point(380, 6)
+        Me.lblTableName.Name = "lblTableName"
+        Me.lblTableName.Size = New System.Drawing.Size(110, 20)
+        Me.lblTableName.StateNormal.ShortText.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold)
+        Me.lblTableName.TabIndex = 8
+        '
+        'btnAddColumn
+        '
+        Me.btnAddColumn.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btnAddColumn.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnAddColumn.Location = New System.Drawing.Point(53, 3)
+        Me.btnAddColumn.Name = "btnAddColumn"
+        Me.btnAddColumn.Size = New System.Drawing.Size(90, 25)
+        Me.btnAddColumn.TabIndex = 9
+        Me.btnAddColumn.TabStop = False
+        Me.btnAddColumn.Values.Text = "Add Column"
+        '
+        'btnDeleteColumn
+        '
+        Me.btnDeleteColumn.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btnDeleteColumn.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnDeleteColumn.Location = New System.Drawing.Point(145, 3)
+        Me.btnDeleteColumn.Name = "btnDeleteColumn"
+        Me.btnDeleteColumn.Size = New System.Drawing.Size(100, 25)
+        Me.btnDeleteColumn.TabIndex = 10
+        Me.btnDeleteColumn.TabStop = False
+        Me.btnDeleteColumn.Values.Text = "Delete Column"
+        '
+        'btnSaveGrid
+        '
+        Me.btnSaveGrid.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btnSaveGrid.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnSaveGrid.Location = New System.Drawing.Point(247, 3)
+        Me.btnSaveGrid.Name = "btnSaveGrid"
+        Me.btnSaveGrid.Size = New System.Drawing.Size(100, 25)
+        Me.btnSaveGrid.TabIndex = 11
+        Me.btnSaveGrid.TabStop = False
+        Me.btnSaveGrid.Values.Text = "Save Changes"
+        '
         'pnlForm
         '
         Me.pnlForm.BackColor = System.Drawing.Color.White
@@ -393,14 +442,14 @@ Partial Class SuperHomeTable
         Me.btnSave.TabStop = False
         Me.btnSave.Values.Text = "Save"
         '
-        'SuperHomeTable
+        'HomeGrid
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.Transparent
         Me.Controls.Add(Me.pnlForm)
         Me.Controls.Add(Me.pnlGrid)
-        Me.Name = "SuperHomeTable"
+        Me.Name = "HomeGrid"
         Me.Size = New System.Drawing.Size(504, 446)
         Me.pnlGrid.ResumeLayout(False)
         Me.pnlGrid.PerformLayout()
@@ -419,5 +468,9 @@ Partial Class SuperHomeTable
     Friend WithEvents btnSave As ComponentFactory.Krypton.Toolkit.KryptonButton
     Friend WithEvents pnlFormControls As System.Windows.Forms.Panel
     Friend WithEvents chEditInGrid As ComponentFactory.Krypton.Toolkit.KryptonCheckBox
+    Friend WithEvents lblTableName As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents btnAddColumn As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents btnDeleteColumn As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents btnSaveGrid As ComponentFactory.Krypton.Toolkit.KryptonButton
 
 End Class
