@@ -918,9 +918,9 @@ Partial Public Class HomeGrid
     Private Sub btnDeleteRecord_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnDeleteRecord.Click
 
         For Each r As DataGridViewRow In grdMain.SelectedRows
-            ' The grid is bound, so removing its row also deletes the matching row in the bound
-            ' table through the binding source.
-            grdMain.Rows.Remove(r)
+            ' Removing the bound item through the binding source deletes the matching row in the
+            ' bound table, and the grid drops its row.
+            DataSource.Remove(r.DataBoundItem)
         Next
 
     End Sub

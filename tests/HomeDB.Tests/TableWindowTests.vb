@@ -1,0 +1,185 @@
+Imports HomeDBControls
+Imports HomeDB
+Imports ComponentFactory.Krypton.Toolkit
+
+''' <summary>
+''' The table window as the main window opens it: SuperSubTable2(1, table.Data, all tables, ...)
+''' shown modally, then the table read again from its files.
+''' </summary>
+Public Class TableWindowTests
+    Private ReadOnly Db As Database
+
+    Public Sub New()
+        Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "homedb-tables-" & Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(folder)
+        Db = New Database("Test", folder)
+    End Sub
+
+    Private Function AddTable(ByVal name As String, ParamArray columns() As DataColumn) As HomeDB.Table
+        Ui.AnswerInput(name)
+        Assert.True(Db.AddTable())
+        Dim t As HomeDB.Table = Db.Table(name)
+        t.Data.Tables(0).Columns.AddRange(columns)
+        t.SaveData()
+        t.LoadData()
+        Return t
+    End Function
+
+    Private Function AllData() As DataSet()
+        Return Db.Tables.Cast(Of HomeDB.Table)().Select(Function(t) t.Data).ToArray()
+    End Function
+
+    ''' <summary>Opens the window on Table, runs Act inside it, and reads the table back.</summary>
+    Private Sub Open(ByVal table As HomeDB.Table, ByVal act As Action(Of SuperSubTable2), Optional ByVal edition As Integer = 1)
+        Ui.OnForm(Of SuperSubTable2)(act)
+        Dim view As New SuperSubTable2(edition, table.Data, AllData(), "", "", "", False)
+        view.ShowDialog()
+        Ui.Check()
+        table.LoadData()
+    End Sub
+
+    Private Sub AnswerNewColumn(ByVal name As String, ByVal type As String, Optional ByVal auto As Boolean = False)
+        Ui.OnForm(Of NewColumn)(Sub(f)
+                                    f.tbColumnName.Text = name
+                                    f.cboDataType.SelectedItem = type
+                                    f.chAuto.Checked = auto
+                                    f.btnSave.PerformClick()
+                                End Sub)
+    End Sub
+
+    Private Function FormInput(ByVal grid As HomeGrid, ByVal column As String) As Control
+        Return grid.pnlFormControls.Controls(column)
+    End Function
+
+    <Fact>
+    Public Sub ColumnsOfEachTypeAreAddedAndDeletedAndSaved()
+        Dim books As HomeDB.Table = AddTable("Books")
+        Dim columns As String() = Nothing
+        ' A table with no columns offers to add one as the window opens.
+        Ui.AnswerMessage("Yes")
+        AnswerNewColumn("Title", "Text")
+        Open(books, Sub(w)
+                        AnswerNewColumn("Pages", "Number (Integer)", True)
+                        w.HomeGrid1.btnAddColumn.PerformClick()
+                        AnswerNewColumn("Price", "Number (Decimal)")
+                        w.HomeGrid1.btnAddColumn.PerformClick()
+                        AnswerNewColumn("Read", "Yes/No")
+                        w.HomeGrid1.btnAddColumn.PerformClick()
+                        AnswerNewColumn("Bought", "Date")
+                        w.HomeGrid1.btnAddColumn.PerformClick()
+                        AnswerNewColumn("Shelf", "Text")
+                        w.HomeGrid1.btnAddColumn.PerformClick()
+                        Ui.OnForm(Of DeleteColumn)(Sub(f)
+                                                       f.cboColumns.SelectedItem = "Shelf"
+                                                       f.btnDelete.PerformClick()
+                                                   End Sub)
+                        w.HomeGrid1.btnDeleteColumn.PerformClick()
+                        columns = w.HomeGrid1.grdMain.Columns.Cast(Of DataGridViewColumn)().Select(Function(c) c.Name).ToArray()
+                        Assert.IsType(Of KryptonDataGridViewDateTimePickerColumn)(w.HomeGrid1.grdMain.Columns("Bought"))
+                        w.HomeGrid1.btnSaveGrid.PerformClick()
+                    End Sub)
+        Assert.Equal({"Bought", "Pages", "Price", "Read", "Title"}, columns.OrderBy(Function(c) c).ToArray())
+        Dim cols As DataColumnCollection = books.Data.Tables(0).Columns
+        Assert.Equal({"Title", "Pages", "Price", "Read", "Bought"}, cols.Cast(Of DataColumn)().Select(Function(c) c.ColumnName).ToArray())
+        Assert.Equal({GetType(String), GetType(Integer), GetType(Decimal), GetType(Boolean), GetType(DateTime)}, cols.Cast(Of DataColumn)().Select(Function(c) c.DataType).ToArray())
+        Assert.True(cols("Pages").AutoIncrement)
+    End Sub
+
+    <Fact>
+    Public Sub RowsAreAddedEditedAndDeletedThenSaved()
+        Dim books As HomeDB.Table = AddTable("Books", New DataColumn("Title", GetType(String)), New DataColumn("Pages", GetType(Integer)))
+        Open(books, Sub(w)
+                        Dim g As HomeGrid = w.HomeGrid1
+                        For Each title As String In {"Emma", "Dune", "Ulysses"}
+                            g.btnNewRecord.PerformClick()
+                            FormInput(g, "Title").Text = title
+                            FormInput(g, "Pages").Text = "100"
+                            g.btnSave.PerformClick()
+                        Next
+                        ' Double-click opens the selected row in the record form.
+                        g.grdMain.Rows(1).Selected = True
+                        Ui.Raise(g.grdMain, "OnMouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 5, 30, 0))
+                        Assert.Equal("Dune", FormInput(g, "Title").Text)
+                        FormInput(g, "Pages").Text = "412"
+                        g.btnSave.PerformClick()
+                        ' Edit in grid.
+                        g.chEditInGrid.Checked = True
+                        g.grdMain.Rows(0).Cells("Title").Value = "Emma!"
+                        ' Delete Record removes the selected row.
+                        g.grdMain.ClearSelection()
+                        g.grdMain.Rows(2).Selected = True
+                        g.btnDeleteRecord.PerformClick()
+                        g.btnSaveGrid.PerformClick()
+                    End Sub)
+        Dim rows As DataRowCollection = books.Data.Tables(0).Rows
+        Assert.Equal(2, rows.Count)
+        Assert.Equal({"Emma!", "Dune"}, rows.Cast(Of DataRow)().Select(Function(r) r("Title")).ToArray())
+        Assert.Equal(412, rows(1)("Pages"))
+    End Sub
+
+    <Fact>
+    Public Sub ClosingWithoutSaveKeepsTheFiles()
+        Dim books As HomeDB.Table = AddTable("Books", New DataColumn("Title", GetType(String)))
+        Open(books, Sub(w)
+                        w.HomeGrid1.btnNewRecord.PerformClick()
+                        FormInput(w.HomeGrid1, "Title").Text = "Emma"
+                        w.HomeGrid1.btnSave.PerformClick()
+                        Assert.Equal(1, w.HomeGrid1.grdMain.Rows.Count)
+                        w.Close()
+                    End Sub)
+        Assert.Equal(0, books.Data.Tables(0).Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub FilterNarrowsTheRowsAndComesBackWithTheTable()
+        Dim books As HomeDB.Table = AddTable("Books", New DataColumn("Title", GetType(String)), New DataColumn("Pages", GetType(Integer)))
+        books.Data.Tables(0).Rows.Add("Emma", 300)
+        books.Data.Tables(0).Rows.Add("Dune", 412)
+        books.Data.Tables(0).Rows.Add("Ulysses", 700)
+        books.SaveData()
+        Dim shown As Integer = -1
+        Open(books, Sub(w)
+                        Ui.OnForm(Of ApplyFilter)(Sub(f)
+                                                      f.cboColumns.SelectedItem = "Pages"
+                                                      f.cboOperator.SelectedItem = "Is greater than"
+                                                      f.pnlControl.Controls(0).Text = "350"
+                                                      f.btnAdd.PerformClick()
+                                                      f.btnSaveClose.PerformClick()
+                                                  End Sub)
+                        w.HomeGrid1.btnFilter.PerformClick()
+                        shown = w.HomeGrid1.grdMain.Rows.Count
+                        w.HomeGrid1.btnSaveGrid.PerformClick()
+                    End Sub)
+        Assert.Equal(2, shown)
+        Open(books, Sub(w)
+                        shown = w.HomeGrid1.grdMain.Rows.Count
+                        w.Close()
+                    End Sub)
+        Assert.Equal(2, shown)
+        Assert.Equal(3, books.Data.Tables(0).Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub EditionTwoDropDownColumnListsTheLinkedTable()
+        Dim authors As HomeDB.Table = AddTable("Authors", New DataColumn("Name", GetType(String)))
+        authors.Data.Tables(0).Rows.Add("Austen")
+        authors.Data.Tables(0).Rows.Add("Herbert")
+        authors.SaveData()
+        Dim books As HomeDB.Table = AddTable("Books", New DataColumn("Title", GetType(String)))
+        Dim items As Object() = Nothing
+        Open(books, Sub(w)
+                        Ui.OnForm(Of HomeDBControls.DropDown)(Sub(f)
+                                                                  f.cboTable.SelectedItem = "Authors"
+                                                                  f.cboColumn.SelectedItem = "Name"
+                                                                  f.btnSelect.PerformClick()
+                                                              End Sub)
+                        AnswerNewColumn("Author", "Drop Down")
+                        w.HomeGrid1.btnAddColumn.PerformClick()
+                        Dim col = Assert.IsType(Of KryptonDataGridViewComboBoxColumn)(w.HomeGrid1.grdMain.Columns("Author"))
+                        items = col.Items.Cast(Of Object)().ToArray()
+                        w.HomeGrid1.btnSaveGrid.PerformClick()
+                    End Sub, 2)
+        Assert.Equal({"Austen", "Herbert"}, items)
+        Assert.Equal("Authors", books.Data.Tables("DropDowns").Rows(0)("Table"))
+    End Sub
+End Class
