@@ -185,11 +185,11 @@ Partial Class HomeGrid
         Me.grdMain.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
                     Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.grdMain.Location = New System.Drawing.Point(3, 34)
+        Me.grdMain.Location = New System.Drawing.Point(3, 54)
         Me.grdMain.Name = "grdMain"
         Me.grdMain.RowHeadersVisible = False
         Me.grdMain.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
-        Me.grdMain.Size = New System.Drawing.Size(344, 409)
+        Me.grdMain.Size = New System.Drawing.Size(344, 389)
         Me.grdMain.StateCommon.BackStyle = CType(40, ComponentFactory.Krypton.Toolkit.PaletteBackStyle)
         Me.grdMain.StateCommon.HeaderColumn.Back.Color1 = System.Drawing.Color.LightSteelBlue
         Me.grdMain.StateCommon.HeaderColumn.Back.Color2 = System.Drawing.Color.White
@@ -272,7 +272,7 @@ Partial Class HomeGrid
         '
         'lblTableName
         '
-        Me.lblTableName.Location = New System.Drawing.Point(380, 6)
+        Me.lblTableName.Location = New System.Drawing.Point(3, 31)
         Me.lblTableName.Name = "lblTableName"
         Me.lblTableName.Size = New System.Drawing.Size(110, 20)
         Me.lblTableName.StateNormal.ShortText.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold)

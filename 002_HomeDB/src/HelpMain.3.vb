@@ -84,7 +84,7 @@ Partial Public Class HelpMain
                     TreeView1.SelectedNode = nodes(i)
                     TreeView1.Select()
                     FoundNode = True
-
+                    Exit Sub
                 Else
                     FoundNode = False
 
@@ -117,9 +117,9 @@ Partial Public Class HelpMain
     Private Sub OpenPanel(ByVal _Node As String, ByVal RecordHistory As Boolean)
         'Popuplate History Array
         If RecordHistory = True Then
-            ' Grows the array by one and puts the new name last. For example, after two visits
-            ' Length is 3, entries sit at 1 and 2, and HistoryPos is 2.
-            ReDim Preserve History(History.Length)
+            ' Drops the entries after HistoryPos and puts the new name last. For example, after two
+            ' visits Length is 3, entries sit at 1 and 2, and HistoryPos is 2.
+            ReDim Preserve History(HistoryPos + 1)
             History(History.Length - 1) = _Node
             HistoryPos = History.Length - 1
         End If
@@ -229,6 +229,11 @@ Partial Public Class HelpMain
         ' The page is opened from the node's Name, not its Text, so the names in the tree and in
         ' OpenPanel must agree.
         OpenPanel(e.Node.Name, RecordHistory)
+    End Sub
+
+    Private Sub TreeView1_BeforeCollapse(ByVal sender As Object, ByVal e As TreeViewCancelEventArgs) Handles TreeView1.BeforeCollapse
+        ' The branch holding the open page stays expanded: collapsing it would select the branch.
+        e.Cancel = TreeView1.SelectedNode IsNot Nothing AndAlso TreeView1.SelectedNode.FullPath.StartsWith(e.Node.FullPath & TreeView1.PathSeparator)
     End Sub
     ''' <summary>
     ''' Only Panels directly inside pnlContainer whose names start with hp, in any case, count as

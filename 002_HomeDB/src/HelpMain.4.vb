@@ -28,13 +28,13 @@ Partial Public Class HelpMain
 
     ''' <summary>Hyperlink to adding new row (count row)</summary>
     Private Sub LinkLabel5_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles _
-        LinkLabel5.LinkClicked
+        LinkLabel5.LinkClicked, LinkLabel6.LinkClicked, lnkToData.LinkClicked
         FindNode(TreeView1.Nodes, "nAddingRows")
     End Sub
 
     ''' <summary>Hyperlink to adding new columns</summary>
     Private Sub lnkAddNewColumns_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles _
-        lnkAddNewColumns.LinkClicked
+        lnkAddNewColumns.LinkClicked, lnkToColumns.LinkClicked
         FindNode(TreeView1.Nodes, "nAddingColumns")
     End Sub
 
@@ -100,10 +100,10 @@ Partial Public Class HelpMain
 
     ''' <summary>Go back through history</summary>
     Private Sub lblBack_Click(sender As Object, e As EventArgs) Handles lblBack.Click
-        ' Back works only when there is an earlier entry, because HistoryPos 0 is the oldest
+        ' Back works only when there is an earlier entry, because HistoryPos 1 is the oldest
         ' topic. RecordHistory is cleared while FindNode runs so that the back step itself is not
         ' added to the history. HistoryPos is decreased only after that jump.
-        If HistoryPos > 0 Then
+        If HistoryPos > 1 Then
             'Prevent back history pos from recording
             RecordHistory = False
             'Find previous node
