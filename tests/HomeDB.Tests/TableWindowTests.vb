@@ -182,4 +182,56 @@ Public Class TableWindowTests
         Assert.Equal({"Austen", "Herbert"}, items)
         Assert.Equal("Authors", books.Data.Tables("DropDowns").Rows(0)("Table"))
     End Sub
+
+    <Fact>
+    Public Sub EditionTwoChildTableButtonOpensTheLinkedRows()
+        Dim authors As HomeDB.Table = AddTable("Authors", New DataColumn("Name", GetType(String)))
+        authors.Data.Tables(0).Rows.Add("Austen")
+        authors.Data.Tables(0).Rows.Add("Herbert")
+        authors.SaveData()
+        Dim books As HomeDB.Table = AddTable("Books", New DataColumn("Title", GetType(String)), New DataColumn("Author", GetType(String)))
+        books.Data.Tables(0).Rows.Add("Emma", "Austen")
+        books.Data.Tables(0).Rows.Add("Dune", "Herbert")
+        books.Data.Tables(0).Rows.Add("Persuasion", "Austen")
+        Dim links As New DataTable("DropDowns")
+        links.Columns.AddRange({New DataColumn("Column"), New DataColumn("Table"), New DataColumn("ColLink"), New DataColumn("Constraints")})
+        links.Rows.Add("Author", "Authors", "Name")
+        books.Data.Tables.Add(links)
+        books.SaveData()
+        books.LoadData()
+        Dim titles As String() = Nothing
+        Open(authors, Sub(w)
+                          Dim g As HomeGrid = w.HomeGrid1
+                          g.grdMain.Rows(0).Selected = True
+                          Ui.Raise(g.grdMain, "OnMouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 5, 30, 0))
+                          Ui.OnForm(Of SuperSubTable2)(Sub(child)
+                                                           titles = child.HomeGrid1.grdMain.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells("Title").Value)).ToArray()
+                                                           child.Close()
+                                                       End Sub)
+                          CType(g.pnlForm.Controls("Books"), Button).PerformClick()
+                          w.Close()
+                      End Sub, 2)
+        Assert.Equal({"Emma", "Persuasion"}, titles)
+    End Sub
+
+    <Fact>
+    Public Sub EditionTwoLinkColumnSetsAPathThroughTheLinkDialog()
+        Dim books As HomeDB.Table = AddTable("Books", New DataColumn("Title", GetType(String)))
+        books.Data.Tables(0).Rows.Add("Emma")
+        books.SaveData()
+        Open(books, Sub(w)
+                        Dim g As HomeGrid = w.HomeGrid1
+                        AnswerNewColumn("Cover", "Link")
+                        g.btnAddColumn.PerformClick()
+                        Assert.IsType(Of DataGridViewLinkColumn)(g.grdMain.Columns("Cover"))
+                        Ui.OnForm(Of Link)(Sub(f)
+                                               f.tbPath.Text = "/tmp/emma.png"
+                                               f.btnSave.PerformClick()
+                                           End Sub)
+                        Ui.Raise(g.grdMain, "OnCellContentClick", New DataGridViewCellEventArgs(g.grdMain.Columns("Cover").Index, 0))
+                        g.btnSaveGrid.PerformClick()
+                    End Sub, 2)
+        Assert.Equal("/tmp/emma.png", books.Data.Tables(0).Rows(0)("Cover"))
+        Assert.Equal("Cover", books.Data.Tables("Links").Rows(0)("Column"))
+    End Sub
 End Class

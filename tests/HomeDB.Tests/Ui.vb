@@ -71,6 +71,6 @@ Public Module Ui
 
     ''' <summary>Raises a protected event method of a control, such as OnMouseDoubleClick.</summary>
     Public Sub Raise(ByVal c As Control, ByVal method As String, ByVal e As EventArgs)
-        GetType(Control).GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {e})
+        c.GetType().GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {e})
     End Sub
 End Module
