@@ -831,6 +831,12 @@ Partial Public Class HomeGrid
 #End Region
 
 #Region "+++++++++++++Page UI Events++++++++++++++++"
+    Private Sub HomeGrid_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        ' The grid may make its columns again when it is first shown, so the saved layout is applied
+        ' once more.
+        Me_DataSourceChanged(Me, DataSource)
+    End Sub
+
     Private Sub btnNewRecord_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNewRecord.Click
 
         OpenForm(FormMode.NewRecord)

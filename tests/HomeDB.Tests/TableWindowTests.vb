@@ -234,4 +234,19 @@ Public Class TableWindowTests
         Assert.Equal("/tmp/emma.png", books.Data.Tables(0).Rows(0)("Cover"))
         Assert.Equal("Cover", books.Data.Tables("Links").Rows(0)("Column"))
     End Sub
+
+    <Fact>
+    Public Sub ColumnWidthsAreKeptBySave()
+        Dim books As HomeDB.Table = AddTable("Books", New DataColumn("Title", GetType(String)), New DataColumn("Pages", GetType(Integer)))
+        Open(books, Sub(w)
+                        w.HomeGrid1.grdMain.Columns("Title").Width = 180
+                        w.HomeGrid1.btnSaveGrid.PerformClick()
+                    End Sub)
+        Dim width As Integer
+        Open(books, Sub(w)
+                        width = w.HomeGrid1.grdMain.Columns("Title").Width
+                        w.Close()
+                    End Sub)
+        Assert.Equal(180, width)
+    End Sub
 End Class
