@@ -23,9 +23,9 @@ Public Class Restore
     End Sub
 
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
-        Dim Location() As String = Split(tbDatabase.Text, "\")
+        Dim Location() As String = Split(tbDatabase.Text, IO.Path.DirectorySeparatorChar)
         Dim AccessLevel As String = "4 - Full Access"
-        ' A trailing backslash leaves an empty last element; dropping it makes the last element
+        ' A trailing separator leaves an empty last element; dropping it makes the last element
         ' the file name.
         If Location(Location.Length - 1) = "" Then
             ReDim Preserve Location(Location.Length - 2)
@@ -33,7 +33,8 @@ Public Class Restore
         ' Home.hbak restores into Documents\HomeDB\Databases\Home.
         DBLocation = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\HomeDB\Databases\" & DBName
         ' Strips the file name to leave its folder, so "C:\Bak\Home\Home.hbak" gives
-        ' "C:\Bak\Home\"; the whole folder is copied.
+        ' "C:\Bak\Home\" (under Mono, "/bak/Home/Home.hbak" gives "/bak/Home/"); the whole folder is
+        ' copied.
         Dim hbakLoc As String = tbDatabase.Text.Replace(Location(Location.Length - 1), "")
         CopyDirectory(hbakLoc, DBLocation, True)
         MessageBox.Show("Database restored successfully", "Restored", MessageBoxButtons.OK, MessageBoxIcon.Information)
