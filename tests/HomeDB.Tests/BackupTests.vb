@@ -8,7 +8,6 @@ Public Class BackupTests
     Implements IDisposable
 
     Private Shared ReadOnly Home As String = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments)
-    Private Shared ReadOnly Root As String = Home & "/HomeDB"
     Private Shared ReadOnly Backups As String = Home & "/Backups"
     Private Shared ReadOnly BackupFolder As String = Backups & "/Home - HomeDB Backup"
     Private ReadOnly Main As HomeDB.HomeDB
@@ -30,35 +29,22 @@ Public Class BackupTests
                                    End If
                                End Sub
         Watch.Start()
-        For Each folder As String In {Root, Backups}
-            If IO.Directory.Exists(folder) Then IO.Directory.Delete(folder, True)
-        Next
-        IO.Directory.CreateDirectory(Root & "/Configuration")
+        If IO.Directory.Exists(Backups) Then IO.Directory.Delete(Backups, True)
         IO.Directory.CreateDirectory(Backups)
-        IO.File.WriteAllText(Root & "/Configuration/Launch.txt", "False")
-        Main = New HomeDB.HomeDB()
-        Main.Show()
+        Main = Ui.StartMainWindow()
         ' The database "Home": Books with two rows and Friends with one.
-        Ui.OnForm(Of NewDatabase)(Sub(f)
-                                      f.tbName.Text = "Home"
-                                      f.btnSave.PerformClick()
-                                  End Sub)
-        Main.tsNewDatabase.PerformClick()
-        Ui.Check()
+        Ui.NewDatabase(Main, "Home")
         AddTable("Books", {"Title", "Pages"}, {"Emma", 474}, {"Dune", 412})
         AddTable("Friends", {"Name", "Age"}, {"Ann", 31})
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Watch.Dispose()
-        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            f.Close()
-        Next
+        Ui.CloseAll()
     End Sub
 
     Private Sub AddTable(ByVal name As String, ByVal columns As String(), ParamArray rows As Object()())
-        Ui.AnswerInput(name)
-        Main.tsNewTable.PerformClick()
+        Ui.AddTable(Main, name)
         Dim t As HomeDB.Table = Main.CurrentDatabase.Table(name)
         t.Data.Tables(0).Columns.Add(columns(0), GetType(String))
         t.Data.Tables(0).Columns.Add(columns(1), GetType(Integer))
@@ -121,12 +107,12 @@ Public Class BackupTests
     Public Sub BackupThenRestoreGivesTheSameTablesAndRows()
         Dim before As String() = Contents()
         Assert.Equal("Backup completed!", CopyBackup()())
-        Assert.True(IO.File.Exists(BackupFolder & "/Home.hbak"), "#1")
+        Assert.True(IO.File.Exists(BackupFolder & "/Home.hbak"))
 
         ' The database goes away, and comes back from its .hbak.
         Ui.AnswerMessage("Yes")
         Main.tsDeleteDatabase.PerformClick()
-        Assert.False(IO.Directory.Exists(Root & "/Databases/Home"), "#2")
+        Assert.False(IO.Directory.Exists(Ui.Root & "/Databases/Home"))
         Dim message As Func(Of String) = Nothing
         Ui.OnForm(Of Restore)(Sub(f)
                                   AnswerFile(BackupFolder & "/Home.hbak", "Open")
@@ -137,15 +123,10 @@ Public Class BackupTests
         Main.tsRestore.PerformClick()
         Ui.Check()
         Assert.Equal("Database restored successfully", message())
-        Assert.True(IO.File.Exists(Root & "/Databases/Home/Books/Books.xml"), "#3")
+        Assert.True(IO.File.Exists(Ui.Root & "/Databases/Home/Books/Books.xml"))
         Assert.Contains("Home", Main.HomeDBMain.Databases.Select(Function(d) d.Name))
 
-        Ui.OnForm(Of DatabaseSelector)(Sub(f)
-                                           f.cboDatabases.SelectedItem = "Home"
-                                           f.btnOpen.PerformClick()
-                                       End Sub)
-        Main.tsOpenDatabase.PerformClick()
-        Ui.Check()
+        Ui.OpenDatabase(Main, "Home")
         Assert.Equal("Home", Main.lblCurrentDatabase.Text)
         Assert.Equal({"Books: Emma, 474; Dune, 412", "Friends: Ann, 31"}, before)
         Assert.Equal(before, Contents())

@@ -7,49 +7,19 @@ Imports HomeDBControls
 Public Class MainWindowTests
     Implements IDisposable
 
-    Private Shared ReadOnly Root As String = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "/HomeDB"
     Private ReadOnly Main As HomeDB.HomeDB
 
     Public Sub New()
-        If IO.Directory.Exists(Root) Then IO.Directory.Delete(Root, True)
-        IO.Directory.CreateDirectory(Root & "/Configuration")
-        IO.File.WriteAllText(Root & "/Configuration/Launch.txt", "False")
-        Main = New HomeDB.HomeDB()
-        Main.Show()
+        Main = Ui.StartMainWindow()
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            f.Close()
-        Next
+        Ui.CloseAll()
     End Sub
 
     Private Function Tables() As String()
         Return Main.pnlTables.Controls.OfType(Of ComponentFactory.Krypton.Toolkit.KryptonLabel)().Select(Function(l) l.Text).ToArray()
     End Function
-
-    Private Sub NewDatabase(ByVal name As String)
-        Ui.OnForm(Of NewDatabase)(Sub(f)
-                                      f.tbName.Text = name
-                                      f.btnSave.PerformClick()
-                                  End Sub)
-        Main.tsNewDatabase.PerformClick()
-        Ui.Check()
-    End Sub
-
-    Private Sub AddTable(ByVal name As String)
-        Ui.AnswerInput(name)
-        Main.tsNewTable.PerformClick()
-    End Sub
-
-    Private Sub OpenDatabase(ByVal name As String)
-        Ui.OnForm(Of DatabaseSelector)(Sub(f)
-                                           f.cboDatabases.SelectedItem = name
-                                           f.btnOpen.PerformClick()
-                                       End Sub)
-        Main.tsOpenDatabase.PerformClick()
-        Ui.Check()
-    End Sub
 
     <Fact>
     Public Sub NewDatabaseRefusesEmptyAndExistingNames()
@@ -63,9 +33,9 @@ Public Class MainWindowTests
         Main.tsNewDatabase.PerformClick()
         Ui.Check()
         Assert.Equal("You must enter a name for the database", messages(0)())
-        Assert.True(IO.Directory.Exists(Root & "/Databases/Library"), "#1")
+        Assert.True(IO.Directory.Exists(Ui.Root & "/Databases/Library"))
         Assert.Equal("Library", Main.lblCurrentDatabase.Text)
-        Assert.True(Main.pnlTables.Visible, "#2")
+        Assert.True(Main.pnlTables.Visible)
 
         Ui.OnForm(Of NewDatabase)(Sub(f)
                                       messages.Add(Ui.AnswerMessage("OK"))
@@ -80,25 +50,25 @@ Public Class MainWindowTests
 
     <Fact>
     Public Sub DatabaseWithTwoTablesIsClosedReopenedAndDeleted()
-        NewDatabase("Library")
-        AddTable("Books")
-        AddTable("Authors")
+        Ui.NewDatabase(Main, "Library")
+        Ui.AddTable(Main, "Books")
+        Ui.AddTable(Main, "Authors")
         Assert.Equal({"Books", "Authors"}, Tables())
-        Assert.True(IO.File.Exists(Root & "/Databases/Library/Books/Books.xsd"), "#3")
-        Assert.True(IO.File.Exists(Root & "/Databases/Library/Authors/Authors.xml"), "#4")
+        Assert.True(IO.File.Exists(Ui.Root & "/Databases/Library/Books/Books.xsd"))
+        Assert.True(IO.File.Exists(Ui.Root & "/Databases/Library/Authors/Authors.xml"))
 
         Dim message As Func(Of String) = Ui.AnswerMessage("OK")
-        AddTable("Books")
+        Ui.AddTable(Main, "Books")
         Assert.Equal("This table already exists in the database. Please enter a different name.", message())
         message = Ui.AnswerMessage("OK")
-        AddTable("")
+        Ui.AddTable(Main, "")
         Assert.Equal("No table name entered", message())
 
         Main.tsCloseDatabase.PerformClick()
         Assert.Equal("", Main.lblCurrentDatabase.Text)
-        Assert.False(Main.pnlTables.Visible, "#5")
+        Assert.False(Main.pnlTables.Visible)
 
-        OpenDatabase("Library")
+        Ui.OpenDatabase(Main, "Library")
         Assert.Equal("Library", Main.lblCurrentDatabase.Text)
         Assert.Equal({"Authors", "Books"}, Tables().OrderBy(Function(t) t).ToArray())
 
@@ -106,22 +76,22 @@ Public Class MainWindowTests
         Ui.AnswerMessage("Yes")
         Ui.Raise(Main.pnlTables.Controls("CancelBooks"), "OnClick", EventArgs.Empty)
         Assert.Equal({"Authors"}, Tables())
-        Assert.False(IO.Directory.Exists(Root & "/Databases/Library/Books"), "#6")
+        Assert.False(IO.Directory.Exists(Ui.Root & "/Databases/Library/Books"))
 
         Ui.AnswerMessage("No")
         Main.tsDeleteDatabase.PerformClick()
-        Assert.True(IO.Directory.Exists(Root & "/Databases/Library"), "#7")
+        Assert.True(IO.Directory.Exists(Ui.Root & "/Databases/Library"))
         Ui.AnswerMessage("Yes")
         Main.tsDeleteDatabase.PerformClick()
-        Assert.False(IO.Directory.Exists(Root & "/Databases/Library"), "#8")
+        Assert.False(IO.Directory.Exists(Ui.Root & "/Databases/Library"))
         Assert.Equal("", Main.lblCurrentDatabase.Text)
-        Assert.True(Main.tsRestore.Available, "#9")
+        Assert.True(Main.tsRestore.Available)
     End Sub
 
     <Fact>
     Public Sub ClickingATableOpensItsWindowAndReadsItBack()
-        NewDatabase("Library")
-        AddTable("Books")
+        Ui.NewDatabase(Main, "Library")
+        Ui.AddTable(Main, "Books")
         Dim label As Control = Main.pnlTables.Controls("Books")
         Ui.AnswerMessage("No")
         Ui.OnForm(Of SuperSubTable2)(Sub(w)
@@ -139,8 +109,8 @@ Public Class MainWindowTests
     Public Sub AboutShowsTheWelcomeBoxWithoutItsButtons()
         Main.tsAbout.PerformClick()
         Dim about As Form1 = Application.OpenForms.OfType(Of Form1)().Single()
-        Assert.True(about.Visible, "#10")
-        Assert.False(about.btnContinue.Visible, "#11")
-        Assert.False(about.btnQuit.Visible, "#12")
+        Assert.True(about.Visible)
+        Assert.False(about.btnContinue.Visible)
+        Assert.False(about.btnQuit.Visible)
     End Sub
 End Class

@@ -65,6 +65,54 @@ Public Module Ui
                End Sub)
     End Sub
 
+    ''' <summary>Where the program keeps its data, under the home folder the tests run with.</summary>
+    Public ReadOnly Root As String = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "/HomeDB"
+
+    ''' <summary>
+    ''' The main window on an emptied data folder, started as the program starts once Launch.txt
+    ''' says False (no welcome box).
+    ''' </summary>
+    Public Function StartMainWindow() As Global.HomeDB.HomeDB
+        If IO.Directory.Exists(Root) Then IO.Directory.Delete(Root, True)
+        IO.Directory.CreateDirectory(Root & "/Configuration")
+        IO.File.WriteAllText(Root & "/Configuration/Launch.txt", "False")
+        Dim main As New Global.HomeDB.HomeDB()
+        main.Show()
+        Return main
+    End Function
+
+    Public Sub CloseAll()
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            f.Close()
+        Next
+    End Sub
+
+    ''' <summary>File > New Database, answered with Name.</summary>
+    Public Sub NewDatabase(ByVal main As Global.HomeDB.HomeDB, ByVal name As String)
+        OnForm(Of Global.HomeDB.NewDatabase)(Sub(f)
+                                                 f.tbName.Text = name
+                                                 f.btnSave.PerformClick()
+                                             End Sub)
+        main.tsNewDatabase.PerformClick()
+        Check()
+    End Sub
+
+    ''' <summary>Database > Add Table, answered with Name.</summary>
+    Public Sub AddTable(ByVal main As Global.HomeDB.HomeDB, ByVal name As String)
+        AnswerInput(name)
+        main.tsNewTable.PerformClick()
+    End Sub
+
+    ''' <summary>File > Open Database, choosing Name.</summary>
+    Public Sub OpenDatabase(ByVal main As Global.HomeDB.HomeDB, ByVal name As String)
+        OnForm(Of Global.HomeDB.DatabaseSelector)(Sub(f)
+                                                      f.cboDatabases.SelectedItem = name
+                                                      f.btnOpen.PerformClick()
+                                                  End Sub)
+        main.tsOpenDatabase.PerformClick()
+        Check()
+    End Sub
+
     Public Function AllControls(ByVal parent As Control) As IEnumerable(Of Control)
         Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(AllControls(c)))
     End Function
