@@ -31,6 +31,8 @@ Public Class BackupTests
         Watch.Start()
         If IO.Directory.Exists(Backups) Then IO.Directory.Delete(Backups, True)
         IO.Directory.CreateDirectory(Backups)
+        ' Mono's file dialog opens in the Desktop folder when the folder it last used is gone.
+        IO.Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.Desktop))
         Main = Ui.StartMainWindow()
         ' The database "Home": Books with two rows and Friends with one.
         Ui.NewDatabase(Main, "Home")
