@@ -136,6 +136,7 @@ Partial Class ApplyFilter
         Me.grdFilter.EditMode = System.Windows.Forms.DataGridViewEditMode.EditProgrammatically
         Me.grdFilter.Location = New System.Drawing.Point(15, 145)
         Me.grdFilter.Name = "grdFilter"
+        Me.grdFilter.ReadOnly = True
         Me.grdFilter.RowHeadersWidth = 20
         Me.grdFilter.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
         Me.grdFilter.Size = New System.Drawing.Size(439, 141)

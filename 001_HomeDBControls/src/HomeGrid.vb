@@ -865,7 +865,12 @@ Partial Public Class HomeGrid
 
     Private Sub btnDeleteColumn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDeleteColumn.Click
         Dim dlg As New DeleteColumn(_DataObject)
-        If dlg.ShowDialog(_Owner) = DialogResult.OK Then Rebind()
+        ' Mono paints the grid as the dialog closes, before ShowDialog returns, so the grid is bound
+        ' again as soon as the column goes: it never paints a column that is gone.
+        Dim removed As System.ComponentModel.CollectionChangeEventHandler = Sub() Rebind()
+        AddHandler _DataObject.Tables(0).Columns.CollectionChanged, removed
+        dlg.ShowDialog(_Owner)
+        RemoveHandler _DataObject.Tables(0).Columns.CollectionChanged, removed
     End Sub
 
     Private Sub btnFilter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFilter.Click
@@ -891,7 +896,9 @@ Partial Public Class HomeGrid
     Private Sub chEditInGrid_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chEditInGrid.CheckedChanged
         ' In-grid editing adds rows through the grid's new row, so New Record is disabled.
         ' Deleting through the grid itself is off in both modes, which leaves row removal to
-        ' Delete Record.
+        ' Delete Record. Mono edits the clicked current cell even with EditProgrammatically, so
+        ' the grid is also read-only while in-grid editing is off.
+        grdMain.ReadOnly = Not chEditInGrid.Checked
         If chEditInGrid.Checked Then
             grdMain.EditMode = DataGridViewEditMode.EditOnEnter
             grdMain.AllowUserToAddRows = True

@@ -86,6 +86,30 @@ Public Class TableWindowTests
     End Sub
 
     <Fact>
+    Public Sub ColumnDeletedFromATableWithRowsLeavesTheWindowAndRows()
+        Dim books As HomeDB.Table = AddTable("Books", New DataColumn("Title", GetType(String)), New DataColumn("Read", GetType(Boolean)))
+        books.Data.Tables(0).Rows.Add("Emma", True)
+        books.Data.Tables(0).Rows.Add("Dune", False)
+        books.SaveData()
+        Dim shown As String() = Nothing
+        Open(books, Sub(w)
+                        Ui.OnForm(Of DeleteColumn)(Sub(f)
+                                                       f.cboColumns.SelectedItem = "Read"
+                                                       f.btnDelete.PerformClick()
+                                                   End Sub)
+                        w.HomeGrid1.btnDeleteColumn.PerformClick()
+                        w.Refresh()
+                        Application.DoEvents()
+                        Assert.True(w.Visible)
+                        shown = w.HomeGrid1.grdMain.Rows.Cast(Of DataGridViewRow)().Select(Function(r) String.Join(",", r.Cells.Cast(Of DataGridViewCell)().Select(Function(c) c.Value))).ToArray()
+                        w.HomeGrid1.btnSaveGrid.PerformClick()
+                    End Sub)
+        Assert.Equal({"Emma", "Dune"}, shown)
+        Assert.Equal({"Title"}, books.Data.Tables(0).Columns.Cast(Of DataColumn)().Select(Function(c) c.ColumnName).ToArray())
+        Assert.Equal(2, books.Data.Tables(0).Rows.Count)
+    End Sub
+
+    <Fact>
     Public Sub RowsAreAddedEditedAndDeletedThenSaved()
         Dim books As HomeDB.Table = AddTable("Books", New DataColumn("Title", GetType(String)), New DataColumn("Pages", GetType(Integer)))
         Open(books, Sub(w)
@@ -115,6 +139,57 @@ Public Class TableWindowTests
         Assert.Equal(2, rows.Count)
         Assert.Equal({"Emma!", "Dune"}, rows.Cast(Of DataRow)().Select(Function(r) r("Title")).ToArray())
         Assert.Equal(412, rows(1)("Pages"))
+    End Sub
+
+    ''' <summary>The mouse events of a user's click in the middle of a cell, in their order.</summary>
+    Private Sub ClickCell(ByVal grid As DataGridView, ByVal column As Integer, ByVal row As Integer)
+        Dim r As Rectangle = grid.GetCellDisplayRectangle(column, row, False)
+        Dim e As New MouseEventArgs(MouseButtons.Left, 1, r.X + r.Width \ 2, r.Y + r.Height \ 2, 0)
+        For Each method As String In {"OnMouseDown", "OnClick", "OnMouseClick", "OnMouseUp"}
+            Ui.Raise(grid, method, e)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub ClickOnTheCurrentCellEditsNeitherTheTableNorTheFilterList()
+        Dim books As HomeDB.Table = AddTable("Books", New DataColumn("Title", GetType(String)), New DataColumn("Pages", GetType(Integer)))
+        books.Data.Tables(0).Rows.Add("Emma", 300)
+        books.Data.Tables(0).Rows.Add("Dune", 412)
+        books.SaveData()
+        Dim shown As Integer = -1
+        Open(books, Sub(w)
+                        Dim g As HomeGrid = w.HomeGrid1
+                        ClickCell(g.grdMain, 0, 0)
+                        Assert.False(g.grdMain.IsCurrentCellInEditMode)
+                        Ui.Raise(g.grdMain, "OnMouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 5, 30, 0))
+                        Assert.Equal("Emma", FormInput(g, "Title").Text)
+                        g.btnClose.PerformClick()
+                        ' With Edit in grid on, the same click edits the cell.
+                        g.chEditInGrid.Checked = True
+                        ClickCell(g.grdMain, 0, 0)
+                        Assert.True(g.grdMain.IsCurrentCellInEditMode)
+                        g.grdMain.CancelEdit()
+                        g.grdMain.EndEdit()
+                        ' In the filter list, Delete removes the clicked item instead of its text.
+                        Ui.OnForm(Of ApplyFilter)(Sub(f)
+                                                      For Each item As String() In {({"Pages", "Is greater than", "350"}), ({"Title", "Equals", "Emma"})}
+                                                          f.cboColumns.SelectedItem = item(0)
+                                                          f.cboOperator.SelectedItem = item(1)
+                                                          f.pnlControl.Controls(0).Text = item(2)
+                                                          f.btnAdd.PerformClick()
+                                                      Next
+                                                      f.grdFilter.CurrentCell = f.grdFilter.Rows(1).Cells(0)
+                                                      ClickCell(f.grdFilter, 0, 1)
+                                                      Assert.False(f.grdFilter.IsCurrentCellInEditMode)
+                                                      Ui.Raise(f.grdFilter, "OnKeyDown", New KeyEventArgs(Keys.Delete))
+                                                      Assert.Equal(1, f.grdFilter.Rows.Count)
+                                                      f.btnSaveClose.PerformClick()
+                                                  End Sub)
+                        g.btnFilter.PerformClick()
+                        shown = g.DataSource.Count
+                        w.Close()
+                    End Sub)
+        Assert.Equal(1, shown)
     End Sub
 
     <Fact>

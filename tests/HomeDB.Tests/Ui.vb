@@ -6,6 +6,15 @@
 Public Module Ui
     Public Failure As Exception
 
+    ' An exception in a window's message loop (a paint, say) ends the test through Check instead
+    ' of showing a box that nobody answers.
+    Sub New()
+        AddHandler Application.ThreadException, Sub(s, e)
+                                                    Failure = e.Exception
+                                                    CloseAll()
+                                                End Sub
+    End Sub
+
     ' Throws what failed inside a dialog, if anything did.
     Public Sub Check()
         Dim ex As Exception = Failure
