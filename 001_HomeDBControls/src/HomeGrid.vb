@@ -38,6 +38,9 @@ Partial Public Class HomeGrid
     'Columns whose cells hold a path opened through the Link dialog
     Private _LinkColumns As New List(Of String)
 
+    'Records added by a click on the grid's new row, in the order added, until a row above is entered
+    Private _NewRows As New List(Of DataRow)
+
     ''' <summary>
     ''' Each dataset's Tables(0) is its main table. A "DropDowns" table in it links columns to other
     ''' tables by name.
@@ -700,6 +703,8 @@ Partial Public Class HomeGrid
     Private Sub SaveToSource()
         grdMain.EndEdit()
         DataSource.EndEdit()
+        If _NewRows.Count > 0 Then grdMain.CurrentCell = Nothing
+        DropNewRows(0)
         SaveColumnWidths()
         SaveColumnOrder()
         _DataObject.WriteXmlSchema(_DataObject.DataSetName & ".xsd")
@@ -911,6 +916,33 @@ Partial Public Class HomeGrid
             btnNewRecord.Enabled = True
         End If
 
+    End Sub
+
+    ' Mono's grid, bound to a data source, loses its new row once that row is entered, and the next
+    ' edit ends the program. So a click on the new row adds the record to the table first, and the
+    ' click lands on that record, above the grid's new row. Where the filter hides an empty record,
+    ' there is none to type into: the new row is taken away for that click, which then hits nothing.
+    Private Sub grdMain_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles grdMain.MouseDown
+        If grdMain.NewRowIndex < 0 OrElse grdMain.HitTest(e.X, e.Y).RowIndex <> grdMain.NewRowIndex Then Exit Sub
+        _NewRows.Add(_DataObject.Tables(0).Rows.Add())
+        If grdMain.HitTest(e.X, e.Y).RowIndex <> grdMain.NewRowIndex Then Exit Sub
+        DropNewRows(0)
+        grdMain.AllowUserToAddRows = False
+        grdMain.BeginInvoke(New MethodInvoker(Sub() grdMain.AllowUserToAddRows = chEditInGrid.Checked))
+    End Sub
+
+    ' A record added that way goes again if it has no value when a row above it is entered.
+    Private Sub grdMain_RowEnter(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles grdMain.RowEnter
+        Dim entered As DataRowView = TryCast(grdMain.Rows(e.RowIndex).DataBoundItem, DataRowView)
+        DropNewRows(If(entered Is Nothing, 0, _NewRows.IndexOf(entered.Row) + 1))
+    End Sub
+
+    'Of the records added after the first Keep of them, deletes those that still have no value
+    Private Sub DropNewRows(ByVal Keep As Integer)
+        For Each r As DataRow In _NewRows.Skip(Keep).ToList()
+            _NewRows.Remove(r)
+            If r.Table.Columns.Cast(Of DataColumn)().All(Function(c) c.AutoIncrement OrElse r(c).ToString() = "") Then r.Delete()
+        Next
     End Sub
 
     Private Sub grdMain_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles grdMain.Leave

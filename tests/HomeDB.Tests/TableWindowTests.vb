@@ -141,6 +141,72 @@ Public Class TableWindowTests
         Assert.Equal(412, rows(1)("Pages"))
     End Sub
 
+    ''' <summary>Keys as the message loop hands them on, each in turn: characters to the grid's
+    ''' editing control, Tab through key preprocessing, which moves to the next cell.</summary>
+    Private Sub TypeKeys(ByVal grid As DataGridView, ByVal text As String)
+        For Each ch As Char In text
+            Dim c As Control = grid.EditingControl
+            Dim m As Message = Message.Create(c.Handle, If(ch = vbTab, &H100, &H102), New IntPtr(If(ch = vbTab, Keys.Tab, AscW(ch))), IntPtr.Zero)
+            If ch = vbTab Then
+                c.PreProcessMessage(m)
+            Else
+                c.GetType().GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {m})
+            End If
+            Application.DoEvents()
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub RecordTypedIntoTheGridsNewRowIsSavedAndAnEmptyOneIsNot()
+        Dim id As New DataColumn("ID", GetType(Integer)) With {.AutoIncrement = True}
+        Dim books As HomeDB.Table = AddTable("Books", New DataColumn("Title", GetType(String)), New DataColumn("Pages", GetType(Integer)), id)
+        books.Data.Tables(0).Rows.Add("Emma", 300)
+        books.Data.Tables(0).Rows.Add("Dune", 412)
+        books.SaveData()
+        Dim shown As Integer
+        Open(books, Sub(w)
+                        Dim g As HomeGrid = w.HomeGrid1
+                        Dim title As Integer = g.grdMain.Columns("Title").Index
+                        g.chEditInGrid.Checked = True
+                        ' The new row entered from the row above it and left without a value.
+                        ClickCell(g.grdMain, title, 1)
+                        ClickCell(g.grdMain, title, 2)
+                        ClickCell(g.grdMain, title, 0)
+                        shown = g.grdMain.Rows.Count
+                        ClickCell(g.grdMain, title, 2)
+                        TypeKeys(g.grdMain, "Atlas" & vbTab & "150" & vbTab)
+                        ClickCell(g.grdMain, title, 0)
+                        ' Entered again, and saved without a value.
+                        ClickCell(g.grdMain, title, 3)
+                        g.btnSaveGrid.PerformClick()
+                    End Sub)
+        Assert.Equal(3, shown)
+        Dim rows As DataRowCollection = books.Data.Tables(0).Rows
+        Assert.Equal({"Emma", "Dune", "Atlas"}, rows.Cast(Of DataRow)().Select(Function(r) r("Title")).ToArray())
+        Assert.Equal(150, rows(2)("Pages"))
+    End Sub
+
+    <Fact>
+    Public Sub ClickOnTheNewRowUnderAFilterThatHidesAnEmptyRecordAddsNone()
+        Dim books As HomeDB.Table = AddTable("Books", New DataColumn("Title", GetType(String)), New DataColumn("Pages", GetType(Integer)))
+        books.Data.Tables(0).Rows.Add("Emma", 300)
+        books.SaveData()
+        Dim shown As Integer
+        Open(books, Sub(w)
+                        Dim g As HomeGrid = w.HomeGrid1
+                        g.Filter.AddFilterItem(books.Data.Tables(0).Columns("Pages"), "Is greater than", "100")
+                        g.Filter.SetFilter()
+                        g.chEditInGrid.Checked = True
+                        ClickCell(g.grdMain, 0, 1)
+                        Assert.Equal(0, g.grdMain.CurrentCellAddress.Y)
+                        Application.DoEvents()
+                        shown = g.grdMain.Rows.Count
+                        g.btnSaveGrid.PerformClick()
+                    End Sub)
+        Assert.Equal(2, shown)
+        Assert.Equal(1, books.Data.Tables(0).Rows.Count)
+    End Sub
+
     ''' <summary>The mouse events of a user's click in the middle of a cell, in their order.</summary>
     Private Sub ClickCell(ByVal grid As DataGridView, ByVal column As Integer, ByVal row As Integer)
         Dim r As Rectangle = grid.GetCellDisplayRectangle(column, row, False)
