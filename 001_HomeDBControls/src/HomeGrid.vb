@@ -919,16 +919,34 @@ Partial Public Class HomeGrid
     End Sub
 
     ' Mono's grid, bound to a data source, loses its new row once that row is entered, and the next
-    ' edit ends the program. So a click on the new row adds the record to the table first, and the
-    ' click lands on that record, above the grid's new row. Where the filter hides an empty record,
-    ' there is none to type into: the new row is taken away for that click, which then hits nothing.
-    Private Sub grdMain_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles grdMain.MouseDown
-        If grdMain.NewRowIndex < 0 OrElse grdMain.HitTest(e.X, e.Y).RowIndex <> grdMain.NewRowIndex Then Exit Sub
+    ' edit ends the program. So a click on the new row, or a key that goes on to it from the last
+    ' record, adds the record to the table first, and the grid goes to that record, above its new
+    ' row. Where the filter hides an empty record, there is none to go to: the new row is taken
+    ' away meanwhile.
+    Private Sub AddNewRow()
+        Dim count As Integer = grdMain.RowCount
         _NewRows.Add(_DataObject.Tables(0).Rows.Add())
-        If grdMain.HitTest(e.X, e.Y).RowIndex <> grdMain.NewRowIndex Then Exit Sub
+        If grdMain.RowCount > count Then Exit Sub
         DropNewRows(0)
         grdMain.AllowUserToAddRows = False
         grdMain.BeginInvoke(New MethodInvoker(Sub() grdMain.AllowUserToAddRows = chEditInGrid.Checked))
+    End Sub
+
+    Private Sub grdMain_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles grdMain.MouseDown
+        If grdMain.NewRowIndex >= 0 AndAlso grdMain.HitTest(e.X, e.Y).RowIndex = grdMain.NewRowIndex Then AddNewRow()
+    End Sub
+
+    ' The keys come to the control that edits the current cell, where there is one.
+    Private Sub grdMain_EditingControlShowing(ByVal sender As Object, ByVal e As DataGridViewEditingControlShowingEventArgs) Handles grdMain.EditingControlShowing
+        RemoveHandler e.Control.PreviewKeyDown, AddressOf grdMain_PreviewKeyDown
+        AddHandler e.Control.PreviewKeyDown, AddressOf grdMain_PreviewKeyDown
+    End Sub
+
+    ' Down, Enter, and Tab from the last column go on from the last record to the new row.
+    Private Sub grdMain_PreviewKeyDown(ByVal sender As Object, ByVal e As PreviewKeyDownEventArgs) Handles grdMain.PreviewKeyDown
+        Dim cell As Point = grdMain.CurrentCellAddress
+        If cell.Y < 0 OrElse cell.Y <> grdMain.NewRowIndex - 1 Then Exit Sub
+        If e.KeyData = Keys.Down OrElse e.KeyData = Keys.Enter OrElse (e.KeyData = Keys.Tab AndAlso grdMain.Columns(cell.X).DisplayIndex = grdMain.ColumnCount - 1) Then AddNewRow()
     End Sub
 
     ' A record added that way goes again if it has no value when a row above it is entered.

@@ -142,13 +142,13 @@ Public Class TableWindowTests
     End Sub
 
     ''' <summary>Keys as the message loop hands them on, each in turn: characters to the grid's
-    ''' editing control, Tab through key preprocessing, which moves to the next cell.</summary>
+    ''' editing control, Tab through key preprocessing, which goes to the next cell.</summary>
     Private Sub TypeKeys(ByVal grid As DataGridView, ByVal text As String)
         For Each ch As Char In text
             Dim c As Control = grid.EditingControl
             Dim m As Message = Message.Create(c.Handle, If(ch = vbTab, &H100, &H102), New IntPtr(If(ch = vbTab, Keys.Tab, AscW(ch))), IntPtr.Zero)
             If ch = vbTab Then
-                c.PreProcessMessage(m)
+                c.PreProcessControlMessage(m)
             Else
                 c.GetType().GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {m})
             End If
@@ -175,14 +175,16 @@ Public Class TableWindowTests
                         shown = g.grdMain.Rows.Count
                         ClickCell(g.grdMain, title, 2)
                         TypeKeys(g.grdMain, "Atlas" & vbTab & "150" & vbTab)
+                        ' Tab from the last column goes on to a new record.
+                        TypeKeys(g.grdMain, vbTab & "Kiwi")
                         ClickCell(g.grdMain, title, 0)
                         ' Entered again, and saved without a value.
-                        ClickCell(g.grdMain, title, 3)
+                        ClickCell(g.grdMain, title, 4)
                         g.btnSaveGrid.PerformClick()
                     End Sub)
         Assert.Equal(3, shown)
         Dim rows As DataRowCollection = books.Data.Tables(0).Rows
-        Assert.Equal({"Emma", "Dune", "Atlas"}, rows.Cast(Of DataRow)().Select(Function(r) r("Title")).ToArray())
+        Assert.Equal({"Emma", "Dune", "Atlas", "Kiwi"}, rows.Cast(Of DataRow)().Select(Function(r) r("Title")).ToArray())
         Assert.Equal(150, rows(2)("Pages"))
     End Sub
 
