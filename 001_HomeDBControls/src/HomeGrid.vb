@@ -38,7 +38,7 @@ Partial Public Class HomeGrid
     'Columns whose cells hold a path opened through the Link dialog
     Private _LinkColumns As New List(Of String)
 
-    'Records added by a click on the grid's new row, in the order added, until a row above is entered
+    'Records added by AddNewRow, in the order added, until a row above is entered or Save drops them
     Private _NewRows As New List(Of DataRow)
 
     ''' <summary>
