@@ -1,5 +1,6 @@
 using System;
 using System.Data;
+using System.Globalization;
 using MySql.Data.MySqlClient;
 using HomeDB.Connection;
 
@@ -350,11 +351,11 @@ namespace HomeDB.BO
         #region Expenses
         /// <summary>
         /// The date is written as yyyy-MM-dd, the MySQL DATE literal form, so the time of day is
-        /// dropped. count and expense go in through string.Format's default number formatting.
+        /// dropped. count and expense are formatted with the invariant culture.
         /// </summary>
         public void AddExpense(uint ware_id, uint mc_id, string comment, DateTime date, double count, double expense)
         {
-            string q = string.Format(__q_add_new_expense, ware_id, mc_id, __escape(comment), date.ToString("yyyy-MM-dd"), count, expense);
+            string q = string.Format(CultureInfo.InvariantCulture, __q_add_new_expense, ware_id, mc_id, __escape(comment), date.ToString("yyyy-MM-dd"), count, expense);
             __connector.ExecuteQuery(q);
         }
 
@@ -362,7 +363,7 @@ namespace HomeDB.BO
         {
           // expense_id fills {0} in the WHERE clause. The remaining arguments follow the SET
           // order, {1} to {6}.
-          string q = string.Format(__q_update_expense, expense_id, ware_id, mc_id, __escape(comment), date.ToString("yyyy-MM-dd"), count, expense);
+          string q = string.Format(CultureInfo.InvariantCulture, __q_update_expense, expense_id, ware_id, mc_id, __escape(comment), date.ToString("yyyy-MM-dd"), count, expense);
           __connector.ExecuteQuery(q);
         }
 
@@ -422,6 +423,10 @@ namespace HomeDB.BO
                     text += " and ";
                 }
                 text += "(exps_date='" + date.ToString("yyyy-MM-dd") + "')";
+            }
+            if (text == "")
+            {
+                text = "1=1";
             }
             q = string.Format(__q_get_expenses_friendly_filter, text);
             DataSet ds = __connector.GetDS(q);
@@ -530,7 +535,7 @@ namespace HomeDB.BO
         /// </summary>
         public void AddIncome(uint income_type_id, DateTime income_date, string income_comment, float income_value)
         {
-            string q = string.Format(__q_add_new_income, income_type_id, income_date.ToString("yyyy-MM-dd"), __escape(income_comment), income_value);
+            string q = string.Format(CultureInfo.InvariantCulture, __q_add_new_income, income_type_id, income_date.ToString("yyyy-MM-dd"), __escape(income_comment), income_value);
           __connector.ExecuteQuery(q);
         }
 
@@ -580,7 +585,7 @@ namespace HomeDB.BO
         /// </summary>
         public void UpdateIncome(uint id_income, uint income_type_id, DateTime income_date, string income_comment, float income_value)
         {
-            string q = string.Format(__q_update_income, id_income, income_type_id, income_date.ToString("yyyy-MM-dd"), __escape(income_comment), income_value);
+            string q = string.Format(CultureInfo.InvariantCulture, __q_update_income, id_income, income_type_id, income_date.ToString("yyyy-MM-dd"), __escape(income_comment), income_value);
             __connector.ExecuteQuery(q);
         }
 
