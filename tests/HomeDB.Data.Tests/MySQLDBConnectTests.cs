@@ -1,5 +1,6 @@
 using System;
 using System.Data;
+using System.Reflection;
 using HomeDB.Connection;
 using Xunit;
 
@@ -64,6 +65,15 @@ namespace HomeDB.Data.Tests
         {
             db.Close();
             Assert.False(db.Active);
+        }
+
+        // The runtime calls the finalizer on its own thread, where a throw ends the program.
+        [Fact]
+        public void ObjectNeverConnectedIsFinalizedWithoutAThrow()
+        {
+            MySQLDBConnect unconnected = new MySQLDBConnect();
+            GC.SuppressFinalize(unconnected);
+            typeof(MySQLDBConnect).GetMethod("Finalize", BindingFlags.NonPublic | BindingFlags.Instance).Invoke(unconnected, null);
         }
     }
 }

@@ -117,7 +117,10 @@ namespace HomeDB.Connection
         ~MySQLDBConnect()
         {
             // The finalizer closes the connection if the caller never called Close.
-            this.Close();
+            if (__connection != null)
+            {
+                this.Close();
+            }
         }
     }
 }
