@@ -1,6 +1,0 @@
-Namespace HomeDB
-Partial Class Form2
-    Inherits System.Windows.Forms.Form
-
-End Class
-End Namespace
