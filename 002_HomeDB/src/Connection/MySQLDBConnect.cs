@@ -84,7 +84,7 @@ namespace HomeDB.Connection
         public object ExecuteScalar(String query)
         {
             __command = new MySqlCommand(query, __connection);
-            return ((MySqlCommand)__command).ExecuteScalar();
+            return __command.ExecuteScalar();
         }
 
         /// <summary>
@@ -95,7 +95,7 @@ namespace HomeDB.Connection
         public int ExecuteQuery(String query)
         {
             __command = new MySqlCommand(query, __connection);
-            return ((MySqlCommand)__command).ExecuteNonQuery();
+            return __command.ExecuteNonQuery();
         }
 
         /// <summary>
