@@ -996,7 +996,7 @@ Partial Public Class HomeGrid
         Dim fld As String = ""
         Dim QueryLink As String = ""
         Dim lookvalue As String = ""
-        Dim sdga As DataSet
+        Dim subTable As DataSet
         Dim i As Integer
         Dim j As Integer
 
@@ -1008,7 +1008,7 @@ Partial Public Class HomeGrid
         For i = 0 To _SubTables.Length - 1
             ' Buttons are matched by their Text, which AddSubTableButtons set to the table name.
             If _SubTables(i).Tables(0).TableName = CType(sender, ComponentFactory.Krypton.Toolkit.KryptonButton).Text Then
-                sdga = _SubTables(i)
+                subTable = _SubTables(i)
 
                 For j = 0 To _SubTables(i).Tables("DropDowns").Rows.Count - 1
                     If _SubTables(i).Tables("DropDowns").Rows(j).Item("Table") = _DataObject.Tables(0).TableName Then
@@ -1023,8 +1023,8 @@ Partial Public Class HomeGrid
         Next
 
         'The child table opens showing only the rows linked to the selected record
-        If Not IsNothing(sdga) Then
-            Dim child As New SuperSubTable2(WorldClass.Edition, sdga, _AllTables, fld, lookvalue, WorldClass.FormCachePath, SaveToSource_OnFormSave)
+        If Not IsNothing(subTable) Then
+            Dim child As New SuperSubTable2(WorldClass.Edition, subTable, _AllTables, fld, lookvalue, WorldClass.FormCachePath, SaveToSource_OnFormSave)
             child.SetBindingFilter(lookvalue, fld)
             child.ShowDialog(_Owner)
         End If

@@ -499,14 +499,14 @@ Public Class MainForm
     End Sub
 
     Private Sub pbLogo_Click(sender As Object, e As EventArgs) Handles pbLogo.Click
-        Dim numo As New OpenFileDialog
-        numo.ShowDialog()
+        Dim dlgOpenFile As New OpenFileDialog
+        dlgOpenFile.ShowDialog()
         ' A new OpenFileDialog returns "" on Cancel.
-        If numo.FileName <> "" Then
+        If dlgOpenFile.FileName <> "" Then
             Try
-                pbLogo.Image = Image.FromFile(numo.FileName)
+                pbLogo.Image = Image.FromFile(dlgOpenFile.FileName)
                 ShowImage()
-                SaveLogo(numo.FileName, True)
+                SaveLogo(dlgOpenFile.FileName, True)
             Catch ex As Exception
                 ' Any failure in the load, copy or save shows this same message.
                 MessageBox.Show("This file type is not recognised by the program.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)

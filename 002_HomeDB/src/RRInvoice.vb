@@ -195,7 +195,6 @@ Public Class RRInvoice
                                         BoardingDays = BoardingDays + 1
                                         b = b.AddDays(1)
                                     Loop
-                                    Dim hnot As Decimal = 0
                                     boardingservice = dsBoarding.Tables(0).Rows(u)("Service")
 
                                     If BoardingDays = 0 Then
@@ -284,7 +283,7 @@ Skip:
                                     ' Starts on the Monday and moves one day after every flag,
                                     ' whether the flag is set or not, so MON to SUN map to the
                                     ' Monday through the Monday plus 6.
-                                    Dim Bingo As Date = dDay
+                                    Dim WalkDay As Date = dDay
                                     ' The new invoice date is saved to Walks.xml at once, before
                                     ' this invoice is built. Running the same week again finds no
                                     ' due walks, and the save stays even if a later step throws.
@@ -299,52 +298,52 @@ Skip:
 
                                     If Not IsDBNull(dsWalks.Tables(0).Rows(u)("MON")) Then
                                         If CBool(dsWalks.Tables(0).Rows(u)("MON")) = True Then
-                                            SetWalkTransaction(Bingo, InvoiceFrequency, u)
+                                            SetWalkTransaction(WalkDay, InvoiceFrequency, u)
                                         End If
                                     End If
-                                    Bingo = Bingo.AddDays(1)
+                                    WalkDay = WalkDay.AddDays(1)
 
                                     If Not IsDBNull(dsWalks.Tables(0).Rows(u)("TUE")) Then
                                         If CBool(dsWalks.Tables(0).Rows(u)("TUE")) = True Then
-                                            SetWalkTransaction(Bingo, InvoiceFrequency, u)
+                                            SetWalkTransaction(WalkDay, InvoiceFrequency, u)
                                         End If
                                     End If
-                                    Bingo = Bingo.AddDays(1)
+                                    WalkDay = WalkDay.AddDays(1)
 
                                     If Not IsDBNull(dsWalks.Tables(0).Rows(u)("WED")) Then
                                         If CBool(dsWalks.Tables(0).Rows(u)("WED")) = True Then
-                                            SetWalkTransaction(Bingo, InvoiceFrequency, u)
+                                            SetWalkTransaction(WalkDay, InvoiceFrequency, u)
                                         End If
                                     End If
-                                    Bingo = Bingo.AddDays(1)
+                                    WalkDay = WalkDay.AddDays(1)
 
                                     If Not IsDBNull(dsWalks.Tables(0).Rows(u)("THU")) Then
                                         If CBool(dsWalks.Tables(0).Rows(u)("THU")) = True Then
-                                            SetWalkTransaction(Bingo, InvoiceFrequency, u)
+                                            SetWalkTransaction(WalkDay, InvoiceFrequency, u)
                                         End If
                                     End If
-                                    Bingo = Bingo.AddDays(1)
+                                    WalkDay = WalkDay.AddDays(1)
 
 
                                     If Not IsDBNull(dsWalks.Tables(0).Rows(u)("FRI")) Then
                                         If CBool(dsWalks.Tables(0).Rows(u)("FRI")) = True Then
-                                            SetWalkTransaction(Bingo, InvoiceFrequency, u)
+                                            SetWalkTransaction(WalkDay, InvoiceFrequency, u)
                                         End If
                                     End If
-                                    Bingo = Bingo.AddDays(1)
+                                    WalkDay = WalkDay.AddDays(1)
 
 
                                     If Not IsDBNull(dsWalks.Tables(0).Rows(u)("SAT")) Then
                                         If CBool(dsWalks.Tables(0).Rows(u)("SAT")) = True Then
-                                            SetWalkTransaction(Bingo, InvoiceFrequency, u)
+                                            SetWalkTransaction(WalkDay, InvoiceFrequency, u)
                                         End If
                                     End If
-                                    Bingo = Bingo.AddDays(1)
+                                    WalkDay = WalkDay.AddDays(1)
 
 
                                     If Not IsDBNull(dsWalks.Tables(0).Rows(u)("SUN")) Then
                                         If CBool(dsWalks.Tables(0).Rows(u)("SUN")) = True Then
-                                            SetWalkTransaction(Bingo, InvoiceFrequency, u)
+                                            SetWalkTransaction(WalkDay, InvoiceFrequency, u)
                                         End If
                                     End If
                                 End If
