@@ -6,7 +6,7 @@ using Xunit;
 
 namespace HomeDB.Data.Tests
 {
-    // Needs the local server set up by setup.sql; .ci/mysql-tests runs these.
+    // Needs the local server set up by setup.sql; tests/run runs these.
     public class MySQLDBConnectTests : IDisposable
     {
         // MySQLDBConnect takes only SQL text, so the rows are written as literals.
