@@ -49,6 +49,9 @@ Public Class ApplyFilter
     ''' other type a text box.
     ''' </summary>
     Private Sub cboColumns_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboColumns.SelectedIndexChanged
+        For i As Integer = pnlControl.Controls.Count - 1 To 0 Step -1
+            pnlControl.Controls(i).Dispose()
+        Next
         pnlControl.Controls.Clear()
 
         Dim col As DataColumn
@@ -178,7 +181,9 @@ Public Class ApplyFilter
     Private Sub SetRow(ByRef row As DataGridViewRow)
         row.Cells(0).Value = cboColumns.Text
         row.Cells(1).Value = cboOperator.Text
-        If TypeOf pnlControl.Controls(0) Is KryptonCheckBox Then
+        If pnlControl.Controls.Count = 0 Then
+            row.Cells(2).Value = ""
+        ElseIf TypeOf pnlControl.Controls(0) Is KryptonCheckBox Then
             row.Cells(2).Value = DirectCast(pnlControl.Controls(0), KryptonCheckBox).Checked.ToString
         ElseIf TypeOf pnlControl.Controls(0) Is KryptonDateTimePicker Then
             row.Cells(2).Value = DirectCast(pnlControl.Controls(0), KryptonDateTimePicker).Value.ToLongDateString
