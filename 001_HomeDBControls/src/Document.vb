@@ -25,7 +25,11 @@ Public Class Document
             _DocumentContent = _ApplicationInstance.Documents.Open(Path)
             _DocumentContent.Activate()
         Catch ex As System.Runtime.InteropServices.COMException
-
+            _DocumentContent = Nothing
+            _ApplicationInstance.DisplayAlerts = Microsoft.Office.Interop.Word.WdAlertLevel.wdAlertsNone
+            _ApplicationInstance.Quit()
+            _ApplicationInstance = Nothing
+            Throw
         End Try
 
     End Sub
