@@ -18,7 +18,17 @@ Public Class NewColumn
             MessageBox.Show("Please enter all details", "Stop", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Return False
         End If
+        If ColumnExists(tbColumnName.Text) Then
+            MessageBox.Show("A column with this name already exists", "Stop", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Return False
+        End If
         Return True
+    End Function
+    Private Function ColumnExists(ByVal Name As String) As Boolean
+        For Each Col As DataColumn In _DataObject.Tables(0).Columns
+            If Col.ColumnName = Name Then Return True
+        Next
+        Return False
     End Function
     Private Sub btnSave_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSave.Click
 
@@ -54,7 +64,8 @@ Public Class NewColumn
                     Try
                         Row = _DataObject.Tables("Links").Rows.Add()
                     Catch ex As Exception
-
+                        MessageBox.Show("The data set has no Links table", "Stop", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        Exit Sub
                     End Try
 
                     Row.Item("Column") = NewColumn.ColumnName
@@ -82,12 +93,15 @@ Public Class NewColumn
         ElseIf cboDataType.Text = "Drop Down" Then
             ' LinkTable and LinkColumn change only if the picker returns OK. Otherwise the earlier
             ' values stay.
-            Dim dd As New DropDown(_DataObject, _AllTables, tbColumnName.Text)
-            If dd.ShowDialog = Windows.Forms.DialogResult.OK Then
-                LinkTable = dd.cboTable.Text
-                LinkColumn = dd.cboColumn.Text
-                lblDropDown.Text = "[" & dd.cboTable.Text & "].[" & dd.cboColumn.Text & "]"
-            End If
+            chAuto.Enabled = False
+            chAuto.Checked = False
+            Using dd As New DropDown(_DataObject, _AllTables, tbColumnName.Text)
+                If dd.ShowDialog = Windows.Forms.DialogResult.OK Then
+                    LinkTable = dd.cboTable.Text
+                    LinkColumn = dd.cboColumn.Text
+                    lblDropDown.Text = "[" & dd.cboTable.Text & "].[" & dd.cboColumn.Text & "]"
+                End If
+            End Using
         Else
             chAuto.Enabled = False
             chAuto.Checked = False

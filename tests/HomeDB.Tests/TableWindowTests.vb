@@ -86,6 +86,25 @@ Public Class TableWindowTests
     End Sub
 
     <Fact>
+    Public Sub ColumnWithANameAlreadyInTheTableIsRefused()
+        Dim books As HomeDB.Table = AddTable("Books", New DataColumn("Title", GetType(String)))
+        Dim message As Func(Of String) = Nothing
+        Open(books, Sub(w)
+                        Ui.OnForm(Of NewColumn)(Sub(f)
+                                                    message = Ui.AnswerMessage("OK")
+                                                    f.tbColumnName.Text = "Title"
+                                                    f.cboDataType.SelectedItem = "Text"
+                                                    f.btnSave.PerformClick()
+                                                    f.btnClose.PerformClick()
+                                                End Sub)
+                        w.HomeGrid1.btnAddColumn.PerformClick()
+                        w.HomeGrid1.btnSaveGrid.PerformClick()
+                    End Sub)
+        Assert.Equal("A column with this name already exists", message())
+        Assert.Equal(1, books.Data.Tables(0).Columns.Count)
+    End Sub
+
+    <Fact>
     Public Sub ColumnDeletedFromATableWithRowsLeavesTheWindowAndRows()
         Dim books As HomeDB.Table = AddTable("Books", New DataColumn("Title", GetType(String)), New DataColumn("Read", GetType(Boolean)))
         books.Data.Tables(0).Rows.Add("Emma", True)
@@ -324,6 +343,31 @@ Public Class TableWindowTests
                     End Sub, 2)
         Assert.Equal({"Austen", "Herbert"}, items)
         Assert.Equal("Authors", books.Data.Tables("DropDowns").Rows(0)("Table"))
+    End Sub
+
+    <Fact>
+    Public Sub DropDownChosenAfterAnAutoIncrementNumberStaysText()
+        Dim authors As HomeDB.Table = AddTable("Authors", New DataColumn("Name", GetType(String)))
+        Dim books As HomeDB.Table = AddTable("Books", New DataColumn("Title", GetType(String)))
+        Open(books, Sub(w)
+                        Ui.OnForm(Of HomeDBControls.DropDown)(Sub(f)
+                                                                  f.cboTable.SelectedItem = "Authors"
+                                                                  f.cboColumn.SelectedItem = "Name"
+                                                                  f.btnSelect.PerformClick()
+                                                              End Sub)
+                        Ui.OnForm(Of NewColumn)(Sub(f)
+                                                    f.tbColumnName.Text = "Author"
+                                                    f.cboDataType.SelectedItem = "Number (Integer)"
+                                                    f.chAuto.Checked = True
+                                                    f.cboDataType.SelectedItem = "Drop Down"
+                                                    f.btnSave.PerformClick()
+                                                End Sub)
+                        w.HomeGrid1.btnAddColumn.PerformClick()
+                        w.HomeGrid1.btnSaveGrid.PerformClick()
+                    End Sub, 2)
+        Dim author As DataColumn = books.Data.Tables(0).Columns("Author")
+        Assert.Equal(GetType(String), author.DataType)
+        Assert.False(author.AutoIncrement)
     End Sub
 
     <Fact>
