@@ -22,9 +22,14 @@ Public Class SuperSubTable2
     End Property
 
     Public Sub SetConstraints(ByVal Constraints() As String)
+        Dim Combined As String = ""
         For i = 0 To Constraints.Length - 1
-            SetConstraint(Constraints(i))
+            If Constraints(i) <> "" Then
+                If Combined <> "" Then Combined &= " AND "
+                Combined &= "(" & Constraints(i) & ")"
+            End If
         Next
+        If Constraints.Length > 0 Then SetConstraint(Combined)
     End Sub
     Public Sub SetConstraint(ByVal Constraint As String)
         HomeGrid1.DataSource.Filter = Constraint
