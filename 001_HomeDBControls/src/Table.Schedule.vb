@@ -123,7 +123,7 @@ Public Class Schedule
                 DateColumns(DateColumns.Length - 1) = col.HeaderText
                 ReDim Preserve DateColumns(DateColumns.Length)
             End If
-            ReDim Preserve ColumnList(ColumnList.Length - 1)
+            ReDim Preserve ColumnList(col.Index)
             ColumnList(ColumnList.Length - 1) = col.HeaderText
         Next
     End Sub
@@ -218,13 +218,13 @@ Public Class Schedule
         ' Starts as text. The date search runs second, so a name found in both lists ends as
         ' DateType.
         ScheduleType = SchType.TextType
-        For iCols As Integer = 0 To BooleanColumns.Length - 1
+        For iCols As Integer = 0 To BooleanColumns.Length - 2
             If BooleanColumns(iCols) = _Column Then
                 ScheduleType = SchType.BoolType
                 Exit For
             End If
         Next
-        For iCols As Integer = 0 To DateColumns.Length - 1
+        For iCols As Integer = 0 To DateColumns.Length - 2
             If DateColumns(iCols) = _Column Then
                 ScheduleType = SchType.DateType
                 Exit For
@@ -235,11 +235,13 @@ Public Class Schedule
             chValue.Visible = True
             tbValue.Visible = False
             dtpValue.Visible = False
+            chValue.Checked = True
             tbValue.Text = "true"
         ElseIf ScheduleType = SchType.DateType Then
             chValue.Visible = False
             tbValue.Visible = False
             dtpValue.Visible = True
+            dtpValue.Text = Now.ToLongDateString
             tbValue.Text = Now.ToLongDateString
         ElseIf ScheduleType = SchType.TextType Then
             chValue.Visible = False
