@@ -413,7 +413,7 @@ Public Class Table : Inherits ComponentFactory.Krypton.Toolkit.KryptonDataGridVi
             names(i) = Columns(i).HeaderText
             ' At least one selected row is required, or SelectedRows.Item(0) throws. Values are
             ' read in column collection order, not display order.
-            data(i) = SelectedRows.Item(0).Cells(i).Value
+            data(i) = Convert.ToString(SelectedRows.Item(0).Cells(i).Value)
         Next
 
         'open document
@@ -480,7 +480,7 @@ Public Class Table : Inherits ComponentFactory.Krypton.Toolkit.KryptonDataGridVi
 
                     'update everywhere
                     SaveExisting(False)
-                    Return ColToChange
+                    Return _TableData.Tables(0).Columns.Count - 1
                 Catch ex As Exception
                     MessageBox.Show("An error occured while converting the data.", "Stop", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     Return 0
@@ -946,6 +946,11 @@ Public Class Table : Inherits ComponentFactory.Krypton.Toolkit.KryptonDataGridVi
             ' An empty XSD path writes the data file only.
             If Not XSD = "" Then _TableData.WriteXmlSchema(XSD)
             _TableData.WriteXml(XML)
+
+            _XMLPath = XML
+            _XSDPath = XSD
+            _CFGPath = CFG
+            If Not CFG = "" AndAlso DBConfig IsNot Nothing Then SaveConfig()
             Return True
         Catch ex As Exception
             Return False
@@ -989,6 +994,11 @@ Public Class Table : Inherits ComponentFactory.Krypton.Toolkit.KryptonDataGridVi
     ''' <remarks></remarks>
     Private Sub GetConfig()
 
+        If _CFGPath = "" Then
+            DBConfig = Nothing
+            Exit Sub
+        End If
+
         'step 1 - get the plain text and load into strings
         Dim text As String = ""
         Dim reader As IO.StreamReader = New IO.StreamReader(_CFGPath)
@@ -1021,9 +1031,11 @@ Public Class Table : Inherits ComponentFactory.Krypton.Toolkit.KryptonDataGridVi
 
     'Grid events
     Private Sub Table_CellValueChanged(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles Me.CellValueChanged
-        ' Every cell edit stamps config item 1 and rewrites the file. This requires a config with
-        ' at least two items.
-        UpdateConfigItem(1, Now.ToLongDateString & " " & Now.ToShortTimeString)
+        ' Every cell edit stamps config item 1 and rewrites the file. This is skipped unless a
+        ' config with at least two items is loaded.
+        If DBConfig IsNot Nothing AndAlso DBConfig.Length > 1 Then
+            UpdateConfigItem(1, Now.ToLongDateString & " " & Now.ToShortTimeString)
+        End If
     End Sub
     Private Sub Table_ColumnDisplayIndexChanged(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewColumnEventArgs) Handles Me.ColumnDisplayIndexChanged
     End Sub
