@@ -155,12 +155,14 @@ Public Class Database
             ' SaveData writes each table's Data, so every table must have been loaded first.
             DbT.SaveData()
         Next
+        Return True
     End Function
     Public Function LoadTableData() As Boolean
         ' Serialise xml files to _tables
         For Each DbT As Table In _Tables
             DbT.LoadData()
         Next
+        Return True
     End Function
 #End Region
     ' ########################################
