@@ -48,7 +48,7 @@ Public Class DropDown
             End If
 
             If fi.Name.ToUpper.EndsWith(".XML") Then
-                Me.cboTable.Items.Add(fi.Name.Replace(".xml", ""))
+                Me.cboTable.Items.Add(Path.GetFileNameWithoutExtension(fi.Name))
             End If
         Next
     End Sub
