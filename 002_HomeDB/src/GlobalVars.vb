@@ -46,7 +46,7 @@ Module GlobalVars
                 For Each childDir As IO.DirectoryInfo In SourceDir.GetDirectories
                     ' Each child's destination parent is the folder just created, so the parent
                     ' check passes at every deeper level.
-                    CopyDirectory(childDir.FullName, IO.Path.Combine(DestDir.FullName, childDir.Name), Overwrite)
+                    If Not CopyDirectory(childDir.FullName, IO.Path.Combine(DestDir.FullName, childDir.Name), Overwrite) Then Return False
                 Next
             Else
                 ' Source directory does not exist
