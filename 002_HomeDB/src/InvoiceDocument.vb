@@ -83,7 +83,7 @@ Public Class InvoiceDocument
     Public Sub CloseDocument()
         ' Closes the document and turns off the references to the document
         ' and application.
-        _DocumentContent.Close()
+        _DocumentContent.Close(WdSaveOptions.wdDoNotSaveChanges)
         ' Clearing both references stops later calls from using a closed document or a Word
         ' instance that has quit.
         _DocumentContent = Nothing
@@ -99,6 +99,8 @@ Public Class InvoiceDocument
     Public Sub AddValues(ByVal Discount As Decimal)
 
         Dim c As Object
+
+        Try
 
         ' This relies on the document created in OpenDocument still being Word's active document.
         Dim Paragraphs As Paragraphs = _ApplicationInstance.ActiveDocument.Content.Paragraphs
@@ -193,7 +195,7 @@ Public Class InvoiceDocument
             TableDet.Cell(r, 1).Range.Text = ItemText(0) & " :  " & ItemText(1)
             ' Discount lines drop the " :  " separator, so their label and detail run together.
             If ItemText(0).ToLower.Contains("discount applied") = True Then
-                TableDet.Cell(r, 1).Range.Text = TableDet.Cell(r, 1).Range.Text.Replace(" :  ", "")
+                TableDet.Cell(r, 1).Range.Text = ItemText(0) & ItemText(1)
             End If
             TableDet.Cell(r, 2).Range.Text = Format(ItemValue(1), "Currency")
             With TableDet.Cell(r, 1).Range
@@ -299,8 +301,10 @@ Public Class InvoiceDocument
             ' not contain characters that are not allowed in a file name.
             _ApplicationInstance.ActiveDocument.SaveAs(_SaveFolder & "\" & _InvoiceDate.ToLongDateString & "_" & _CustomerName & ".doc")
         End If
+        Finally
         ' Word is quit here, so AddValues can run only once for each instance.
         CloseDocument()
+        End Try
     End Sub
 
 #End Region

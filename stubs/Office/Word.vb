@@ -8,6 +8,10 @@ Namespace Microsoft.Office.Interop.Word
         wdAlertsNone
     End Enum
 
+    Public Enum WdSaveOptions
+        wdDoNotSaveChanges
+    End Enum
+
     Public Enum WdFindWrap
         wdFindContinue
     End Enum
@@ -176,7 +180,7 @@ Namespace Microsoft.Office.Interop.Word
             IO.File.WriteAllText(FileName, _Content.Text.Replace(vbCr, vbCrLf))
         End Sub
 
-        Public Sub Close()
+        Public Sub Close(Optional ByVal SaveChanges As Object = Nothing)
             _Application.Documents._List.Remove(Me)
             If _Application._ActiveDocument Is Me Then _Application._ActiveDocument = _Application.Documents._List.LastOrDefault()
         End Sub
