@@ -126,7 +126,11 @@ Public Class MainForm
             ' 1 and only shows the error.
             If DBConfig.Length > 2 Then
                 If DBConfig(2) <> "" Then
-                    pbLogo.Image = Image.FromFile(DBConfig(2))
+                    Dim OldLogo As Image = pbLogo.Image
+                    Using fs As New FileStream(DBConfig(2), FileMode.Open, FileAccess.Read), img As Image = Image.FromStream(fs)
+                        pbLogo.Image = New Bitmap(img)
+                    End Using
+                    If OldLogo IsNot Nothing Then OldLogo.Dispose()
                     ShowImage()
                     ' An unknown size mode text leaves the picture box's SizeMode unchanged.
                     Select Case DBConfig(3)
@@ -179,6 +183,7 @@ Public Class MainForm
             ChangesMade = False
             AllowColumnDelete = True
             HideImage()
+            If pbLogo.Image IsNot Nothing Then pbLogo.Image.Dispose()
             pbLogo.Image = Nothing
             tsImage_Show.Enabled = False
 
@@ -231,7 +236,7 @@ Public Class MainForm
     ''' </summary>
     Private Sub HighlightSelectedTable(ByVal TableName As String)
         Dim c As Control
-        For Each c In grpMenu.Controls
+        For Each c In grpMenu.Panel.Controls
             If TypeOf c Is KryptonLinkLabel Then
                 If CType(c, Global.ComponentFactory.Krypton.Toolkit.KryptonLinkLabel).Text = TableName Then
                     CType(c, ComponentFactory.Krypton.Toolkit.KryptonLinkLabel).ForeColor = Color.Red
@@ -362,7 +367,10 @@ Public Class MainForm
 
     Private Sub ResetLog()
         tsUsers.Visible = True
+        AllowManageUsers = True
         tsRestore.Visible = True
+        tsDeleteDatabase.Visible = True
+        AllowDeleteDatabase = True
         tsNewTable.Visible = True
         AllowColumnDelete = True
     End Sub
@@ -474,9 +482,11 @@ Public Class MainForm
             'Copy the image into the database folder
             Dim tbFileName() As String = Split(FileName, "\")
             Dim NewFileName As String = tbFileName(tbFileName.Length - 1)
-            ' File.Copy does not overwrite, so an image with the same file name already in DBPath
-            ' throws here.
-            File.Copy(FileName, DBPath & NewFileName)
+            ' An image with the same file name already in DBPath is replaced, unless it is the
+            ' chosen file itself.
+            If String.Compare(Path.GetFullPath(FileName), Path.GetFullPath(DBPath & NewFileName), True) <> 0 Then
+                File.Copy(FileName, DBPath & NewFileName, True)
+            End If
             DBConfig(2) = DBPath & NewFileName
         End If
         Select Case pbLogo.SizeMode
