@@ -117,6 +117,9 @@ Public Class Database
             If Directory.Exists(_FolderPath + ProposedName) Then
                 MessageBox.Show("This table already exists in the database. Please enter a different name.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Return False
+            ElseIf ProposedName.IndexOfAny(Path.GetInvalidFileNameChars()) >= 0 Then
+                MessageBox.Show("The table name contains characters that are not allowed. Please enter a different name.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Return False
             Else
                 Dim ds As DataSet = New DataSet
                 Dim dt As DataTable

@@ -23,6 +23,10 @@ Public Class NewDatabase
             MessageBox.Show("You must enter a name for the database", "Stop", MessageBoxButtons.OK, MessageBoxIcon.Stop)
             Return False
         End If
+        If tbName.Text.IndexOfAny(System.IO.Path.GetInvalidFileNameChars()) >= 0 Then
+            MessageBox.Show("The database name contains characters that are not allowed. Please enter a different name", "Stop", MessageBoxButtons.OK, MessageBoxIcon.Stop)
+            Return False
+        End If
         ' _Root may already end in a backslash; Windows accepts the doubled separator.
         If System.IO.Directory.Exists(_Root & "\" & tbName.Text & "\") Then
             MessageBox.Show("This database already exists. Please enter a different name", "Database Exists", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)

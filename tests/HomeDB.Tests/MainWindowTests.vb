@@ -41,11 +41,16 @@ Public Class MainWindowTests
                                       messages.Add(Ui.AnswerMessage("OK"))
                                       f.tbName.Text = "Library"
                                       f.btnSave.PerformClick()
+                                      messages.Add(Ui.AnswerMessage("OK"))
+                                      f.tbName.Text = "Library/Old"
+                                      f.btnSave.PerformClick()
                                       f.btnClose.PerformClick()
                                   End Sub)
         Main.tsNewDatabase.PerformClick()
         Ui.Check()
         Assert.Equal("This database already exists. Please enter a different name", messages(1)())
+        Assert.Equal("The database name contains characters that are not allowed. Please enter a different name", messages(2)())
+        Assert.False(IO.Directory.Exists(Ui.Root & "/Databases/Library/Old"))
     End Sub
 
     <Fact>
@@ -63,6 +68,9 @@ Public Class MainWindowTests
         message = Ui.AnswerMessage("OK")
         Ui.AddTable(Main, "")
         Assert.Equal("No table name entered", message())
+        message = Ui.AnswerMessage("OK")
+        Ui.AddTable(Main, "Books/Old")
+        Assert.Equal("The table name contains characters that are not allowed. Please enter a different name.", message())
 
         Main.tsCloseDatabase.PerformClick()
         Assert.Equal("", Main.lblCurrentDatabase.Text)
