@@ -19,8 +19,8 @@ Public Class RRInvoice
         ''' These relative paths resolve against the process working directory, not the executable's
         ''' folder.
         ''' </summary>
-        Dim sr As New IO.StreamReader("Addons\RR Invoicing\Config.txt")
-        Dim sr2 As New IO.StreamReader("Addons\RR Invoicing\InvoicePos.txt")
+        Dim sr As IO.StreamReader
+        Dim sr2 As IO.StreamReader
 
         Dim dsTransactions As New DataSet
         Dim dsWalks As New DataSet
@@ -39,23 +39,26 @@ Public Class RRInvoice
             MoveDate()
             If IO.File.Exists("Addons\RR Invoicing\Config.txt") = True Then
 
+                sr = New IO.StreamReader("Addons\RR Invoicing\Config.txt")
                 txt = sr.ReadToEnd
                 sr.Close()
             Else
                 MessageBox.Show("Cannot find Transaction table", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
-                sr.Close()
+                If sr IsNot Nothing Then sr.Close()
                 Exit Sub
             End If
             sr.Dispose()
             If IO.File.Exists("Addons\RR Invoicing\InvoicePos.txt") = True Then
 
+                sr2 = New IO.StreamReader("Addons\RR Invoicing\InvoicePos.txt")
+                Dim PosText As String = sr2.ReadToEnd
+                sr2.Close()
                 ' The file contents must convert to an Integer. Otherwise the conversion throws
                 ' and the catch below shows the error.
-                InvPos = sr2.ReadToEnd
-                sr2.Close()
+                InvPos = PosText
             Else
                 MessageBox.Show("Cannot find invoice configuration", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
-                sr2.Close()
+                If sr2 IsNot Nothing Then sr2.Close()
                 Exit Sub
             End If
             sr.Close()
@@ -204,11 +207,11 @@ Public Class RRInvoice
                                         BoardingCharge = 18
                                     Else
 
-                                        ' The first rate row whose Description matches the service
-                                        ' and whose Start Date is on or before the end of the stay
-                                        ' sets the charge, so row order in the table matters. If
-                                        ' no row matches, the charge stays 0 and the stay line is
-                                        ' left off the invoice.
+                                        ' The first rate row whose Description matches the service,
+                                        ' whose Start Date is on or before the end of the stay and
+                                        ' whose End Date, if any, is not before it sets the charge,
+                                        ' so row order in the table matters. If no row matches, the
+                                        ' charge stays 0 and the stay line is left off the invoice.
                                         For Each br As DataRow In dsBoardingCharges.Tables(0).Rows
                                             If Not IsDBNull(br("Description")) Then
                                                 Dim Readable As Boolean = True
@@ -229,13 +232,15 @@ Public Class RRInvoice
                                                         End If
 
 
-                                                        BoardingCharge = br("Charge")
+                                                        If RB2 = True Then
+                                                            BoardingCharge = br("Charge")
 
 
-                                                        ' Charge per day times days, for example 15 × 3 =
-                                                        ' 45.
-                                                        BoardingCharge = BoardingCharge * BoardingDays
-                                                        GoTo Skip
+                                                            ' Charge per day times days, for example 15 × 3 =
+                                                            ' 45.
+                                                            BoardingCharge = BoardingCharge * BoardingDays
+                                                            GoTo Skip
+                                                        End If
                                                     End If
 
                                                 End If
@@ -265,7 +270,7 @@ Skip:
                     For u As Integer = 0 To dsWalks.Tables(0).Rows.Count - 1
                         ' Both sides are cut to the date, so a time of day stored in Next Invoice
                         ' does not stop the match.
-                        If dtpDate.Value.ToLongDateString & " 00:00" = CDate(dsWalks.Tables(0).Rows(u)("Next Invoice")).ToLongDateString & " 00:00" Then
+                        If Not IsDBNull(dsWalks.Tables(0).Rows(u)("Next Invoice")) AndAlso dtpDate.Value.ToLongDateString & " 00:00" = CDate(dsWalks.Tables(0).Rows(u)("Next Invoice")).ToLongDateString & " 00:00" Then
                             Dim InvoiceFrequency As Integer = 0
                             If IsDBNull(dsWalks.Tables(0).Rows(u)("Invoice Freq.")) Then
                                 ' No frequency set means invoicing weekly.
@@ -390,9 +395,10 @@ Skip:
                                     Dim WalkService As String = drv("Service")
                                     Dim WalkCharge As String = "0.00"
 
-                                    ' The first rate row whose Description matches the service and
-                                    ' whose Start Date is on or before the walk day sets the
-                                    ' price. If no row matches, the price stays "0.00".
+                                    ' The first rate row whose Description matches the service,
+                                    ' whose Start Date is on or before the walk day and whose End
+                                    ' Date, if any, is not before it sets the price. If no row
+                                    ' matches, the price stays "0.00".
                                     For Each wr As DataRow In dsWalkCharges.Tables(0).Rows
                                         If Not IsDBNull(wr("Description")) Then
                                             Dim Readable As Boolean = True
@@ -411,8 +417,10 @@ Skip:
                                                         End If
                                                     End If
 
-                                                    WalkCharge = wr("Charge")
-                                                    GoTo SkipWalk
+                                                    If RB2 = True Then
+                                                        WalkCharge = wr("Charge")
+                                                        GoTo SkipWalk
+                                                    End If
                                                 End If
                                             End If
                                         End If
