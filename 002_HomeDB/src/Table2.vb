@@ -46,7 +46,7 @@ Public Class Table2
         ' table.
         If GetDataOnInit = True Then Me.GetData()
 
-        If IsNothing(TargetGrid) = False Then
+        If IsNothing(TargetGrid) = False AndAlso Me._TableData.Tables.Count > 0 Then
             TargetGrid.DataSource = Me.TableData
         End If
 
