@@ -16,8 +16,8 @@ Public Class Users
         General.StyleGrid(dgvLogins)
 
         If File.Exists(DatabasePath & "Logins.xml") Then
-            ds.ReadXml(DatabasePath & "Logins.xml")
             ds.ReadXmlSchema(DatabasePath & "Logins.xsd")
+            ds.ReadXml(DatabasePath & "Logins.xml")
         Else
             ds = New DataSet
             Dim dt As DataTable = New DataTable("Logins")
@@ -61,9 +61,9 @@ Public Class Users
 
         Dim blFullAccess As Boolean = False
 
-        If ds.Tables(0).Rows.Count > 0 Then
+        If ds.Tables(0).Select().Length > 0 Then
             'Checking to make sure there is at least one full access account
-            For Each drow As DataRow In ds.Tables(0).Rows
+            For Each drow As DataRow In ds.Tables(0).Select()
                 If drow.Item("Access Type") = "4 - Full Access" Then
                     blFullAccess = True
                 End If
@@ -74,7 +74,7 @@ Public Class Users
 
         'Only continue with saving if there is one full access account
         If blFullAccess Then
-            If ds.Tables(0).Rows.Count = 0 Then
+            If ds.Tables(0).Select().Length = 0 Then
                 'Delete login file
                 File.Delete(DatabasePath & "Logins.xml")
                 File.Delete(DatabasePath & "Logins.xsd")
