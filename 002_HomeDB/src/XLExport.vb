@@ -5,8 +5,9 @@ Namespace HomeDB
 Public Class XLExport
 
     Sub ExportToExcel(ByRef DB As Database)
+        Dim xlApp As Excel.Application = Nothing
         Try
-            Dim xlApp As Excel.Application = New Excel.Application
+            xlApp = New Excel.Application
             Dim xlWorkBook As Excel.Workbook
             Dim xlWorkSheet As Excel.Worksheet
             Dim xlRange As Excel.Range
@@ -23,9 +24,9 @@ Public Class XLExport
                 xlWorkSheet.Name = SheetName
                 Try
                     With xlWorkSheet
-                        ' Bounds map to an A1 address. Lower (0, 0) gives "A1" and upper (5, 2)
+                        ' Bounds map to 1-based cells. Lower (0, 0) gives "A1" and upper (5, 2)
                         ' gives "C6", so the range matches the array size.
-                        xlRange = .Range(Chr(arrData.GetLowerBound(1) + 1 + 64) & arrData.GetLowerBound(0) + 1 & ":" & Chr(arrData.GetUpperBound(1) + 1 + 64) & arrData.GetUpperBound(0) + 1)
+                        xlRange = .Range(.Cells(arrData.GetLowerBound(0) + 1, arrData.GetLowerBound(1) + 1), .Cells(arrData.GetUpperBound(0) + 1, arrData.GetUpperBound(1) + 1))
                         xlRange.Value = arrData
                         xlRange.Columns.AutoFit()
                     End With
@@ -52,19 +53,18 @@ Public Class XLExport
 
             ' On cancel nothing is saved, but Excel still quits.
             If sfd.ShowDialog = Windows.Forms.DialogResult.OK Then
-                xlWorkBook.SaveAs(sfd.FileName)
+                xlWorkBook.SaveAs(sfd.FileName, If(sfd.FilterIndex = 1, Excel.XlFileFormat.xlExcel8, Excel.XlFileFormat.xlOpenXMLWorkbook))
             End If
-            xlApp.Quit()
-            xlApp = Nothing
             xlWorkBook = Nothing
-
-            If Not IsNothing(xlApp) Then
-                System.Runtime.InteropServices.Marshal.ReleaseComObject(xlApp)
-
-            End If
         Catch ex As Exception
             ' Any failure during the export lands here, not only a missing Excel.
             MessageBox.Show("An error occured while exporting to Excel. Make sure you have Excel installed on your machine.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            If Not IsNothing(xlApp) Then
+                xlApp.Quit()
+                If System.Runtime.InteropServices.Marshal.IsComObject(xlApp) Then System.Runtime.InteropServices.Marshal.ReleaseComObject(xlApp)
+                xlApp = Nothing
+            End If
         End Try
 
     End Sub

@@ -3,6 +3,11 @@
 ' 2003 XML.
 Namespace Microsoft.Office.Interop.Excel
 
+    Public Enum XlFileFormat
+        xlExcel8
+        xlOpenXMLWorkbook
+    End Enum
+
     Public Class Application
         Public ReadOnly Property Workbooks As New Workbooks
 
@@ -30,9 +35,9 @@ Namespace Microsoft.Office.Interop.Excel
 
         ''' <summary>
         ''' Writes every sheet, in order, as a Worksheet with one Row per sheet row and one Cell
-        ''' per column, up to the last row and column that hold a value.
+        ''' per column, up to the last row and column that hold a value, whatever the FileFormat.
         ''' </summary>
-        Public Sub SaveAs(ByVal Filename As Object)
+        Public Sub SaveAs(ByVal Filename As Object, Optional ByVal FileFormat As Object = Nothing)
             Dim ss As XNamespace = "urn:schemas-microsoft-com:office:spreadsheet"
             ' The default namespace is declared last, so that the elements are written without a prefix.
             Dim Book As New XElement(ss + "Workbook", New XAttribute(XNamespace.Xmlns + "ss", ss), New XAttribute("xmlns", ss),
@@ -79,12 +84,23 @@ Namespace Microsoft.Office.Interop.Excel
         Public Property Name As String
 
         ''' <summary>
-        ''' The cells of an address such as "A1:C6" or "B2".
+        ''' The cells of an address such as "A1:C6" or "B2", or those from the first cell of Cell1
+        ''' to the last of Cell2.
         ''' </summary>
-        Public ReadOnly Property Range(ByVal Cell1 As Object) As Range
+        Public ReadOnly Property Range(ByVal Cell1 As Object, Optional ByVal Cell2 As Object = Nothing) As Range
             Get
+                If Cell2 IsNot Nothing Then Return New Range(Me, DirectCast(Cell1, Range)._First, DirectCast(Cell2, Range)._Last)
                 Dim Corners() As String = CStr(Cell1).Split(":"c)
                 Return New Range(Me, Cell(Corners(0)), Cell(Corners(Corners.Length - 1)))
+            End Get
+        End Property
+
+        ''' <summary>
+        ''' The cell at Row and Column, both counted from 1.
+        ''' </summary>
+        Public ReadOnly Property Cells(ByVal Row As Integer, ByVal Column As Integer) As Range
+            Get
+                Return New Range(Me, (Row, Column), (Row, Column))
             End Get
         End Property
 
@@ -118,8 +134,8 @@ Namespace Microsoft.Office.Interop.Excel
 
     Public Class Range
         Private _Sheet As Worksheet
-        Private _First As (Integer, Integer)
-        Private _Last As (Integer, Integer)
+        Friend _First As (Integer, Integer)
+        Friend _Last As (Integer, Integer)
 
         Friend Sub New(ByVal Sheet As Worksheet, ByVal First As (Integer, Integer), ByVal Last As (Integer, Integer))
             _Sheet = Sheet

@@ -152,6 +152,26 @@ Public Class BackupTests
     End Sub
 
     <Fact>
+    Public Sub ExcelExportKeepsTheColumnsPastZ()
+        Ui.AddTable(Main, "Wide")
+        Dim wide As HomeDB.Table = Main.CurrentDatabase.Table("Wide")
+        Dim names As String() = Enumerable.Range(1, 27).Select(Function(c) "C" & c).ToArray()
+        For Each n As String In names
+            wide.Data.Tables(0).Columns.Add(n)
+        Next
+        wide.SaveData()
+        Dim file As String = Backups & "/Wide.xls"
+        AnswerBackup("Export to Microsoft Excel")
+        AnswerFile(file, "Save")
+        Main.tsBackup.PerformClick()
+        Ui.Check()
+
+        Dim ss As XNamespace = "urn:schemas-microsoft-com:office:spreadsheet"
+        Dim sheet As XElement = XDocument.Load(file).Root.Elements(ss + "Worksheet").Single(Function(s) s.Attribute(ss + "Name").Value = "Wide")
+        Assert.Equal(names, sheet.Descendants(ss + "Data").Select(Function(d) d.Value).ToArray())
+    End Sub
+
+    <Fact>
     Public Sub ExistingBackupIsReplacedOnlyAfterYes()
         IO.Directory.CreateDirectory(BackupFolder)
         IO.File.WriteAllText(BackupFolder & "/old.txt", "old")
