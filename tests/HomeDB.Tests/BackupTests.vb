@@ -134,18 +134,22 @@ Public Class BackupTests
         Assert.Equal(before, Contents())
     End Sub
 
-    <Fact>
-    Public Sub ExcelExportHoldsOneSheetPerTable()
-        Dim file As String = Backups & "/Home.xls"
+    ''' <summary>Exports the database to File; gives back each sheet's rows as text.</summary>
+    Private Function ExportSheets(ByVal file As String) As Dictionary(Of String, String())
         AnswerBackup("Export to Microsoft Excel")
         AnswerFile(file, "Save")
         Main.tsBackup.PerformClick()
         Ui.Check()
 
         Dim ss As XNamespace = "urn:schemas-microsoft-com:office:spreadsheet"
-        Dim sheets = XDocument.Load(file).Root.Elements(ss + "Worksheet").ToDictionary(
+        Return XDocument.Load(file).Root.Elements(ss + "Worksheet").ToDictionary(
             Function(s) s.Attribute(ss + "Name").Value,
             Function(s) s.Descendants(ss + "Row").Select(Function(r) String.Join(", ", r.Elements(ss + "Cell").Select(Function(c) c.Value))).ToArray())
+    End Function
+
+    <Fact>
+    Public Sub ExcelExportHoldsOneSheetPerTable()
+        Dim sheets As Dictionary(Of String, String()) = ExportSheets(Backups & "/Home.xls")
         Assert.Equal({"Books", "Friends"}, sheets.Keys.OrderBy(Function(k) k).ToArray())
         Assert.Equal({"Title, Pages", "Emma, 474", "Dune, 412"}, sheets("Books"))
         Assert.Equal({"Name, Age", "Ann, 31"}, sheets("Friends"))
@@ -160,15 +164,7 @@ Public Class BackupTests
             wide.Data.Tables(0).Columns.Add(n)
         Next
         wide.SaveData()
-        Dim file As String = Backups & "/Wide.xls"
-        AnswerBackup("Export to Microsoft Excel")
-        AnswerFile(file, "Save")
-        Main.tsBackup.PerformClick()
-        Ui.Check()
-
-        Dim ss As XNamespace = "urn:schemas-microsoft-com:office:spreadsheet"
-        Dim sheet As XElement = XDocument.Load(file).Root.Elements(ss + "Worksheet").Single(Function(s) s.Attribute(ss + "Name").Value = "Wide")
-        Assert.Equal(names, sheet.Descendants(ss + "Data").Select(Function(d) d.Value).ToArray())
+        Assert.Equal({String.Join(", ", names)}, ExportSheets(Backups & "/Wide.xls")("Wide"))
     End Sub
 
     <Fact>

@@ -47,6 +47,14 @@ Public Class TableWindowTests
                                 End Sub)
     End Sub
 
+    Private Sub AnswerDropDown(ByVal table As String, ByVal column As String)
+        Ui.OnForm(Of HomeDBControls.DropDown)(Sub(f)
+                                                  f.cboTable.SelectedItem = table
+                                                  f.cboColumn.SelectedItem = column
+                                                  f.btnSelect.PerformClick()
+                                              End Sub)
+    End Sub
+
     Private Function FormInput(ByVal grid As HomeGrid, ByVal column As String) As Control
         Return grid.pnlFormControls.Controls(column)
     End Function
@@ -330,11 +338,7 @@ Public Class TableWindowTests
         Dim books As HomeDB.Table = AddTable("Books", New DataColumn("Title", GetType(String)))
         Dim items As Object() = Nothing
         Open(books, Sub(w)
-                        Ui.OnForm(Of HomeDBControls.DropDown)(Sub(f)
-                                                                  f.cboTable.SelectedItem = "Authors"
-                                                                  f.cboColumn.SelectedItem = "Name"
-                                                                  f.btnSelect.PerformClick()
-                                                              End Sub)
+                        AnswerDropDown("Authors", "Name")
                         AnswerNewColumn("Author", "Drop Down")
                         w.HomeGrid1.btnAddColumn.PerformClick()
                         Dim col = Assert.IsType(Of KryptonDataGridViewComboBoxColumn)(w.HomeGrid1.grdMain.Columns("Author"))
@@ -350,11 +354,7 @@ Public Class TableWindowTests
         Dim authors As HomeDB.Table = AddTable("Authors", New DataColumn("Name", GetType(String)))
         Dim books As HomeDB.Table = AddTable("Books", New DataColumn("Title", GetType(String)))
         Open(books, Sub(w)
-                        Ui.OnForm(Of HomeDBControls.DropDown)(Sub(f)
-                                                                  f.cboTable.SelectedItem = "Authors"
-                                                                  f.cboColumn.SelectedItem = "Name"
-                                                                  f.btnSelect.PerformClick()
-                                                              End Sub)
+                        AnswerDropDown("Authors", "Name")
                         Ui.OnForm(Of NewColumn)(Sub(f)
                                                     f.tbColumnName.Text = "Author"
                                                     f.cboDataType.SelectedItem = "Number (Integer)"
