@@ -44,7 +44,6 @@ Public Class RRInvoice
                 sr.Close()
             Else
                 MessageBox.Show("Cannot find Transaction table", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
-                If sr IsNot Nothing Then sr.Close()
                 Exit Sub
             End If
             sr.Dispose()
@@ -58,7 +57,6 @@ Public Class RRInvoice
                 InvPos = PosText
             Else
                 MessageBox.Show("Cannot find invoice configuration", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
-                If sr2 IsNot Nothing Then sr2.Close()
                 Exit Sub
             End If
             sr.Close()
