@@ -538,7 +538,7 @@ Partial Public Class HomeGrid
                     End If
                 Case "System.DateTime"
                     dtp = New ComponentFactory.Krypton.Toolkit.KryptonDateTimePicker
-                    dtp.Value = DateTime.MinValue
+                    dtp.Value = dtp.MinDate
                     dtp.Name = _DataObject.Tables(0).Columns(i).ColumnName
                     dtp.Location = New Point(tmpWidth + 10, yLoc)
                     dtp.Width = 200

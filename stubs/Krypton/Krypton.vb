@@ -156,22 +156,10 @@ Namespace ComponentFactory.Krypton.Toolkit
     End Class
 
     ''' <summary>
-    ''' A DateTimePicker whose Value also takes dates outside MinDate..MaxDate (the callers set
-    ''' DateTime.MinValue to start blank); such a date is moved to the nearest limit.
+    ''' A DateTimePicker, which refuses a Value outside MinDate..MaxDate.
     ''' </summary>
     Public Class KryptonDateTimePicker
         Inherits DateTimePicker
-
-        Public Shadows Property Value() As Date
-            Get
-                Return MyBase.Value
-            End Get
-            Set(ByVal value As Date)
-                If value < MinDate Then value = MinDate
-                If value > MaxDate Then value = MaxDate
-                MyBase.Value = value
-            End Set
-        End Property
     End Class
 
     ''' <summary>

@@ -138,7 +138,7 @@ Public Class TableWindowTests
 
     <Fact>
     Public Sub RowsAreAddedEditedAndDeletedThenSaved()
-        Dim books As HomeDB.Table = AddTable("Books", New DataColumn("Title", GetType(String)), New DataColumn("Pages", GetType(Integer)))
+        Dim books As HomeDB.Table = AddTable("Books", New DataColumn("Title", GetType(String)), New DataColumn("Pages", GetType(Integer)), New DataColumn("Bought", GetType(Date)))
         Open(books, Sub(w)
                         Dim g As HomeGrid = w.HomeGrid1
                         For Each title As String In {"Emma", "Dune", "Ulysses"}
@@ -152,6 +152,7 @@ Public Class TableWindowTests
                         Ui.Raise(g.grdMain, "OnMouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 5, 30, 0))
                         Assert.Equal("Dune", FormInput(g, "Title").Text)
                         FormInput(g, "Pages").Text = "412"
+                        CType(FormInput(g, "Bought"), KryptonDateTimePicker).Value = #3/5/2024#
                         g.btnSave.PerformClick()
                         ' Edit in grid.
                         g.chEditInGrid.Checked = True
@@ -166,6 +167,7 @@ Public Class TableWindowTests
         Assert.Equal(2, rows.Count)
         Assert.Equal({"Emma!", "Dune"}, rows.Cast(Of DataRow)().Select(Function(r) r("Title")).ToArray())
         Assert.Equal(412, rows(1)("Pages"))
+        Assert.Equal(#3/5/2024#, rows(1)("Bought"))
     End Sub
 
     ''' <summary>Keys as the message loop hands them on, each in turn: characters to the grid's
