@@ -30,7 +30,8 @@ Public Class Restore
         If Location(Location.Length - 1) = "" Then
             ReDim Preserve Location(Location.Length - 2)
         End If
-        ' Home.hbak restores into Documents\HomeDB\Databases\Home.
+        ' Home.hbak restores into Documents\HomeDB\Databases\Home, whether browsed to or typed.
+        DBName = Location(Location.Length - 1).Replace(".hbak", "")
         DBLocation = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\HomeDB\Databases\" & DBName
         ' Strips the file name to leave its folder, so "C:\Bak\Home\Home.hbak" gives
         ' "C:\Bak\Home\" (under Mono, "/bak/Home/Home.hbak" gives "/bak/Home/"); the whole folder is

@@ -128,6 +128,19 @@ Public Class BackupTests
         Assert.True(IO.File.Exists(Ui.Root & "/Databases/Home/Books/Books.xml"))
         Assert.Contains("Home", Main.HomeDBMain.Databases.Select(Function(d) d.Name))
 
+        ' A path typed in, not browsed to, restores into the same folder.
+        Ui.OpenDatabase(Main, "Home")
+        Ui.AnswerMessage("Yes")
+        Main.tsDeleteDatabase.PerformClick()
+        Ui.OnForm(Of Restore)(Sub(f)
+                                  f.tbDatabase.Text = BackupFolder & "/Home.hbak"
+                                  Ui.AnswerMessage("OK")
+                                  f.btnOK.PerformClick()
+                              End Sub)
+        Main.tsRestore.PerformClick()
+        Ui.Check()
+        Assert.True(IO.File.Exists(Ui.Root & "/Databases/Home/Books/Books.xml"))
+
         Ui.OpenDatabase(Main, "Home")
         Assert.Equal("Home", Main.lblCurrentDatabase.Text)
         Assert.Equal({"Books: Emma, 474; Dune, 412", "Friends: Ann, 31"}, before)
