@@ -110,7 +110,23 @@ Public Class Table2
             ' Columns are matched by Caption, not ColumnName. Only the first match is changed, and
             ' if nothing matches nothing is saved.
             If dc.Caption = colOldName Then
+                ' A column that holds data can't change its type, so it is taken out with its
+                ' values and put back in its place. A value that can't convert is left empty.
+                Dim values(Me.TableData.Rows.Count - 1) As Object
+                For i As Integer = 0 To values.Length - 1
+                    values(i) = Me.TableData.Rows(i)(dc)
+                Next
+                Dim ordinal As Integer = dc.Ordinal
+                Me.TableData.Columns.Remove(dc)
                 SetColumnDetails(dc, colNewName, AutoIncrement, colType)
+                Me.TableData.Columns.Add(dc)
+                dc.SetOrdinal(ordinal)
+                For i As Integer = 0 To values.Length - 1
+                    Try
+                        Me.TableData.Rows(i)(dc) = values(i)
+                    Catch ex As Exception
+                    End Try
+                Next
                 Me.ToXml(True)
                 Exit Sub
             End If

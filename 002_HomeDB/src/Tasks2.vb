@@ -12,9 +12,25 @@ Module Tasks2
 
     Public Sub ModifyColumn(ByRef ds As DataSet, ByVal colOldName As String, ByVal colNewName As String, ByVal AutoIncrement As Boolean, ByVal colType As String)
         'Modifying a column in the dataset
-        For Each dc As DataColumn In ds.Tables(0).Columns
+        For Each dc As DataColumn In New ArrayList(ds.Tables(0).Columns)
             If dc.Caption = colOldName Then
+                ' A column that holds data can't change its type, so it is taken out with its
+                ' values and put back in its place. A value that can't convert is left empty.
+                Dim values(ds.Tables(0).Rows.Count - 1) As Object
+                For i As Integer = 0 To values.Length - 1
+                    values(i) = ds.Tables(0).Rows(i)(dc)
+                Next
+                Dim ordinal As Integer = dc.Ordinal
+                ds.Tables(0).Columns.Remove(dc)
                 SetColumnDetails(dc, colNewName, AutoIncrement, colType)
+                ds.Tables(0).Columns.Add(dc)
+                dc.SetOrdinal(ordinal)
+                For i As Integer = 0 To values.Length - 1
+                    Try
+                        ds.Tables(0).Rows(i)(dc) = values(i)
+                    Catch ex As Exception
+                    End Try
+                Next
             End If
         Next
     End Sub
