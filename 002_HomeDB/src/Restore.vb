@@ -18,7 +18,6 @@ Public Class Restore
         ' FileName stays empty when the dialog is cancelled, keeping the earlier choice.
         If ofd.FileName <> "" Then
             tbDatabase.Text = ofd.FileName
-            DBName = ofd.SafeFileName.Replace(".hbak", "")
         End If
     End Sub
 
